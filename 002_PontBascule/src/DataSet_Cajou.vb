@@ -1,0 +1,6 @@
+Partial Class DataSet_Cajou
+    Partial Class R_Ticket_DORTEZODataTable
+
+    End Class
+
+End Class

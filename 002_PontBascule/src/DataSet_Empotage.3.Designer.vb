@@ -1,0 +1,579 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSet_Empotage
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class R_Ticket_EMPRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableR_Ticket_EMP As R_Ticket_EMPDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PB2() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PB2Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PB2' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PB2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property P_declare() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.P_declareColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'P_declare' dans la table 'R_Ticket_EMP' est DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.P_declareColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PNet() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PNetColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PNet' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PNetColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PNet_ContA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PNet_ContAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PNet_ContA' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PNet_ContAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PNet_ContB() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PNet_ContBColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PNet_ContB' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PNet_ContBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ecart() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.ecartColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ecart' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.ecartColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PoidsEmb() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PoidsEmbColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PoidsEmb' dans la table 'R_Ticket_EMP' est DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PoidsEmbColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PoidsEmbA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PoidsEmbAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PoidsEmbA' dans la table 'R_Ticket_EMP' est DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PoidsEmbAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PoidsEmbB() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PoidsEmbBColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PoidsEmbB' dans la table 'R_Ticket_EMP' est DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PoidsEmbBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Transporteur() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.TransporteurColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Transporteur' dans la table 'R_Ticket_EMP' est DB"& _ 
+                            "Null.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.TransporteurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Refoulé() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.RefouléColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Refoulé' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.RefouléColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Remorque() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.RemorqueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Remorque' dans la table 'R_Ticket_EMP' est DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.RemorqueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NbreCont() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.NbreContColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'NbreCont' dans la table 'R_Ticket_EMP' est DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.NbreContColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Conteneur() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.ConteneurColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Conteneur' dans la table 'R_Ticket_EMP' est DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.ConteneurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ConteneurA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.ConteneurAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ConteneurA' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.ConteneurAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Tare_ContA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.Tare_ContAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Tare_ContA' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.Tare_ContAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Tare_Sac_ContA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.Tare_Sac_ContAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Tare_Sac_ContA' dans la table 'R_Ticket_EMP' est D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.Tare_Sac_ContAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NS_ContA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.NS_ContAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'NS_ContA' dans la table 'R_Ticket_EMP' est DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.NS_ContAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ConteneurB() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.ConteneurBColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ConteneurB' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.ConteneurBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Tare_ContB() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.Tare_ContBColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Tare_ContB' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.Tare_ContBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Tare_Sac_ContB() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.Tare_Sac_ContBColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Tare_Sac_ContB' dans la table 'R_Ticket_EMP' est D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.Tare_Sac_ContBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NS_ContB() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.NS_ContBColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'NS_ContB' dans la table 'R_Ticket_EMP' est DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.NS_ContBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Tare_Cont() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.Tare_ContColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Tare_Cont' dans la table 'R_Ticket_EMP' est DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.Tare_ContColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property N_Lot() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.N_LotColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'N_Lot' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.N_LotColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property N_Ticket() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.N_TicketColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'N_Ticket' dans la table 'R_Ticket_EMP' est DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.N_TicketColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property TarePal() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.TarePalColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'TarePal' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.TarePalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property TareCont() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.TareContColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'TareCont' dans la table 'R_Ticket_EMP' est DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.TareContColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property imprime() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.imprimeColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'imprime' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.imprimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Sockage() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.SockageColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Sockage' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.SockageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Empotage() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.EmpotageColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Empotage' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.EmpotageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Fumication() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.FumicationColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Fumication' dans la table 'R_Ticket_EMP' est DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.FumicationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ReUsinage() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.ReUsinageColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ReUsinage' dans la table 'R_Ticket_EMP' est DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.ReUsinageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PrixduJour() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.PrixduJourColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'PrixduJour' dans la table 'R_Ticket_EMP' est DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.PrixduJourColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property MontantPaye() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.MontantPayeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'MontantPaye' dans la table 'R_Ticket_EMP' est DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.MontantPayeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Type() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.TypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Type' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.TypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Site() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableR_Ticket_EMP.SiteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Site' dans la table 'R_Ticket_EMP' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableR_Ticket_EMP.SiteColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmPesee
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtBoxBrisures As System.Windows.Forms.TextBox
+    Friend WithEvents TxtBoxGrainsNoirs As System.Windows.Forms.TextBox
+    Friend WithEvents TxtBoxDemiSombres As System.Windows.Forms.TextBox
+    Friend WithEvents TxtBoxGrainsSpongieux As System.Windows.Forms.TextBox
+    Friend WithEvents TxtBoxGrainsImmatures As System.Windows.Forms.TextBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents TxtBoxTotalHorsNormes As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TxtTauxRefactionME As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents txtDechets As System.Windows.Forms.TextBox
+    Friend WithEvents txtPeaux As System.Windows.Forms.TextBox
+    Friend WithEvents txtCoque As System.Windows.Forms.TextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents txtDemiCerise As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents txtCerise As System.Windows.Forms.TextBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents txtParches As System.Windows.Forms.TextBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents txtMicroBrisures As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents txtMatieresEtrangeres As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents txtCafeVert As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents txtHN As System.Windows.Forms.TextBox
+    Friend WithEvents txtTamisBase As System.Windows.Forms.TextBox
+    Friend WithEvents txtG4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTamis10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents txtG3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTamis12 As System.Windows.Forms.TextBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents txtG2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTamis14 As System.Windows.Forms.TextBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents txtG1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTamis16 As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents txtG0 As System.Windows.Forms.TextBox
+End Class

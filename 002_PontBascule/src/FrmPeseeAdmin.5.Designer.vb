@@ -1,0 +1,52 @@
+Partial Class FrmPeseeAdmin
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtBoxGrainsNoirs As TextBox
+    Friend WithEvents TxtBoxDemiSombres As TextBox
+    Friend WithEvents TxtBoxGrainsSpongieux As TextBox
+    Friend WithEvents TxtBoxGrainsImmatures As TextBox
+    Friend WithEvents Label83 As Label
+    Friend WithEvents TxtBoxTotalHorsNormes As TextBox
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TxtTauxRefactionME As TextBox
+    Friend WithEvents Label92 As Label
+    Friend WithEvents txtDechets As TextBox
+    Friend WithEvents txtPeaux As TextBox
+    Friend WithEvents txtCoque As TextBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents txtDemiCerise As TextBox
+    Friend WithEvents Label94 As Label
+    Friend WithEvents txtCerise As TextBox
+    Friend WithEvents Label95 As Label
+    Friend WithEvents txtParches As TextBox
+    Friend WithEvents Label96 As Label
+    Friend WithEvents txtMicroBrisures As TextBox
+    Friend WithEvents Label97 As Label
+    Friend WithEvents txtMatieresEtrangeres As TextBox
+    Friend WithEvents Label98 As Label
+    Friend WithEvents Label99 As Label
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents txtCafeVert As TextBox
+    Friend WithEvents Label100 As Label
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents txtHN As TextBox
+    Friend WithEvents txtTamisBase As TextBox
+    Friend WithEvents txtG4 As TextBox
+    Friend WithEvents txtTamis10 As TextBox
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Label102 As Label
+    Friend WithEvents txtG3 As TextBox
+    Friend WithEvents txtTamis12 As TextBox
+    Friend WithEvents Label103 As Label
+    Friend WithEvents Label104 As Label
+    Friend WithEvents txtG2 As TextBox
+    Friend WithEvents txtTamis14 As TextBox
+    Friend WithEvents Label105 As Label
+    Friend WithEvents Label106 As Label
+    Friend WithEvents txtG1 As TextBox
+    Friend WithEvents txtTamis16 As TextBox
+    Friend WithEvents Label107 As Label
+    Friend WithEvents Label108 As Label
+    Friend WithEvents txtG0 As TextBox
+    Friend WithEvents Label109 As Label
+End Class

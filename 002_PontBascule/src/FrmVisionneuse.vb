@@ -1,0 +1,5 @@
+Imports DevExpress.XtraEditors
+
+Public Class FrmVisionneuse
+
+End Class
