@@ -1,0 +1,21 @@
+Imports System.Data.OleDb
+
+Public Class AdminLightTests
+
+    <Fact>
+    Public Sub Invalider_remet_le_ticket_en_attente()
+        NouvelleBase()
+        Valeur("INSERT INTO Pesee (codepesee, N_Ticket, poids1, imprime) VALUES (7, '252600007', 12000, true)")
+        Dim Ecran As New AdminLight
+        Ecran.Show()
+        Ecran.ComboBox1.Text = "252600007"
+        Ecran.ComboBox1.SelectedIndex = 0
+        Assert.Equal("7", Ecran.TextBox6.Text)
+        Messages(Sub() Ecran.Button3.PerformClick(), DialogResult.Yes)
+        Dim Attente As New DataTable
+        Call New OleDbDataAdapter("SELECT * FROM Pesee WHERE poids1>0 and Imprime= false", TELLATOR_Cnx).Fill(Attente)
+        Assert.Equal(1, Attente.Rows.Count)
+        Ecran.Close()
+    End Sub
+
+End Class
