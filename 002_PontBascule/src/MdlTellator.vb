@@ -34,12 +34,12 @@ Public Module MdlTellator
     ''' (AnneeEnCours) suivie du rang sur cinq chiffres.
     ''' </summary>
     Public Function fpbNouveauNumero(ByVal NomCompteur As String, ByVal Pas As Integer) As String
-        Dim Cmd As New OleDbCommand("UPDATE Compteur SET DerniereValeur = DerniereValeur + ? WHERE NomCompteur = ?", TELLATOR_Cnx)
+        Dim Cmd As New OleDbCommand("UPDATE Compteur SET DerniereValeur = DerniereValeur + ? WHERE NomTable = ?", TELLATOR_Cnx)
         Cmd.Parameters.AddWithValue("@Pas", Pas)
         Cmd.Parameters.AddWithValue("@NomCompteur", NomCompteur)
         Cmd.ExecuteNonQuery()
         Dim Table As New DataTable
-        Dim Da As New OleDbDataAdapter("SELECT AnneeEnCours, DerniereValeur FROM Compteur WHERE NomCompteur = ?", TELLATOR_Cnx)
+        Dim Da As New OleDbDataAdapter("SELECT AnneeEnCours, DerniereValeur FROM Compteur WHERE NomTable = ?", TELLATOR_Cnx)
         Da.SelectCommand.Parameters.AddWithValue("@NomCompteur", NomCompteur)
         Da.Fill(Table)
         Return Table.Rows(0).Item("AnneeEnCours").ToString & Format(CInt(Table.Rows(0).Item("DerniereValeur")), "00000")
