@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 Public Class AdminLightTests
 
     <Fact>
@@ -12,9 +10,7 @@ Public Class AdminLightTests
         Ecran.ComboBox1.SelectedIndex = 0
         Assert.Equal("7", Ecran.TextBox6.Text)
         Messages(Sub() Ecran.Button3.PerformClick(), DialogResult.Yes)
-        Dim Attente As New DataTable
-        Call New OleDbDataAdapter("SELECT * FROM Pesee WHERE poids1>0 and Imprime= false", TELLATOR_Cnx).Fill(Attente)
-        Assert.Equal(1, Attente.Rows.Count)
+        Assert.Equal(1L, Valeur("SELECT COUNT(*) FROM Pesee WHERE poids1>0 and Imprime= false"))
         Ecran.Close()
     End Sub
 
