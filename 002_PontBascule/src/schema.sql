@@ -233,7 +233,8 @@ CREATE TABLE Fournisseurs (
 
 CREATE TABLE Clients (
     Code_Client INTEGER PRIMARY KEY,
-    nomclient TEXT
+    nomclient TEXT,
+    CodeClient TEXT
 );
 
 CREATE TABLE Exportateurs (

@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("PontBascule"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+cff5ccefb645f5f2774b5814a26d6867631dd0ed"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+891fa2b38a758a4a2a2c32c6dfde058aefd7d352"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("PontBascule"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("PontBascule"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
