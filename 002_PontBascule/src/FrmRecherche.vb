@@ -12,20 +12,18 @@ Public Class FrmRecherche
 #Region "Recherche des pesées de la période"
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Pesees As New DataTable
-        Dim MonDA As New OleDbDataAdapter("SELECT N_Ticket, DateP1, Immatriculation, Fournisseur, Produit, PNet, PNA2 FROM Pesee WHERE DateP1 is not null", TELLATOR_Cnx)
+        ' The weighings whose first weighing (DateP1) falls from the first day to the second, both
+        ' days included.
+        Dim MonDA As New OleDbDataAdapter("SELECT N_Ticket, DateP1, Immatriculation, Fournisseur, Produit, PNet, PNA2 FROM Pesee WHERE DateP1 >= ? AND DateP1 < ? ORDER BY DateP1", TELLATOR_Cnx)
+        MonDA.SelectCommand.Parameters.AddWithValue("@Du", DateTimePicker1.Value.Date)
+        MonDA.SelectCommand.Parameters.AddWithValue("@Au", DateTimePicker2.Value.Date.AddDays(1))
         MonDA.Fill(Pesees)
-        Dim Bilan As DataTable = Pesees.Clone()
         Dim TotalPNet, TotalPNA As Double
         For Each Ligne As DataRow In Pesees.Rows
-            ' DateP1 holds the date of the first weighing as FrmPesee wrote it (the text of Now),
-            ' so the period is compared on the date that CDate reads back, both days included.
-            If CDate(Ligne("DateP1")).Date >= DateTimePicker1.Value.Date And CDate(Ligne("DateP1")).Date <= DateTimePicker2.Value.Date Then
-                Bilan.ImportRow(Ligne)
-                If Not IsDBNull(Ligne("PNet")) Then TotalPNet += Ligne("PNet")
-                If Not IsDBNull(Ligne("PNA2")) Then TotalPNA += Ligne("PNA2")
-            End If
+            If Not IsDBNull(Ligne("PNet")) Then TotalPNet += Ligne("PNet")
+            If Not IsDBNull(Ligne("PNA2")) Then TotalPNA += Ligne("PNA2")
         Next
-        DataGridView1.DataSource = Bilan
+        DataGridView1.DataSource = Pesees
         TextBoxTotalPNet.Text = TotalPNet
         TextBoxTotalPNA.Text = TotalPNA
     End Sub

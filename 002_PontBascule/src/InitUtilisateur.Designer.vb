@@ -192,7 +192,6 @@ Partial Class InitUtilisateur
         Me.Button3.TabIndex = 14
         Me.Button3.Text = "CREER LE COMPTE"
         Me.Button3.UseVisualStyleBackColor = True
-        Me.Button3.Visible = False
         '
         'Panel3
         '
