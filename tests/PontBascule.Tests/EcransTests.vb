@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class EcransTests
 
     <Fact>
@@ -46,27 +44,12 @@ Public Class EcransTests
         Ecran.Close()
     End Sub
 
-    ''' <summary>Clicks a label of the screen and gives the name of the window it opened, closed again.</summary>
-    Private Function Ouvre(ByVal Lien As Label) As String
-        Dim Nom As String = ""
-        Dim Minuteur As New Timer With {.Interval = 30}
-        AddHandler Minuteur.Tick, Sub()
-                                      For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                          If F.Modal Then Nom = F.Name : F.Close()
-                                      Next
-                                  End Sub
-        Minuteur.Start()
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Lien, {EventArgs.Empty})
-        Minuteur.Dispose()
-        Return Nom
-    End Function
-
     <Fact>
     Public Sub Un_compte_cree_est_retrouve_par_PoseQuestion()
         NouvelleBase()
         Dim Ecran As New InitUtilisateur
         Ecran.Show()
-        Ouvre(Ecran.Label4)
+        Ouvre(Sub() Clic(Ecran.Label4))
         Ecran.TextBox2.Text = "secret" : Ecran.TextBox3.Text = "Ville ?" : Ecran.TextBox4.Text = "abidjan"
         Assert.Equal({"Vous avez mal renseigné les champs"}, Messages(Sub() Ecran.Button3.PerformClick()))
         Assert.Equal(1L, Valeur("SELECT COUNT(*) FROM `user`"))
@@ -79,8 +62,8 @@ Public Class EcransTests
         Question.Button1.PerformClick()
         Assert.Equal("Votre Question: Ville ?", Question.Label3.Text)
         Question.Close()
-        Assert.Equal("ModifUtilisateur", Ouvre(Ecran.Label5))
-        Assert.Equal("PoseQuestion", Ouvre(Ecran.Label6))
+        Assert.Equal("ModifUtilisateur", Ouvre(Sub() Clic(Ecran.Label5)))
+        Assert.Equal("PoseQuestion", Ouvre(Sub() Clic(Ecran.Label6)))
         Ecran.Close()
     End Sub
 

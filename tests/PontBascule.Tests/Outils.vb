@@ -57,4 +57,31 @@ Public Module Outils
         Return Vus
     End Function
 
+    ''' <summary>Runs Action and gives the name of the window it opened, closed again.</summary>
+    Public Function Ouvre(ByVal Action As Action) As String
+        Dim Nom As String = ""
+        Dim Avant As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
+        Dim Minuteur As New Timer With {.Interval = 30}
+        AddHandler Minuteur.Tick, Sub()
+                                      For Each F As Form In Application.OpenForms.Cast(Of Form).Except(Avant).ToList()
+                                          If F.Visible Then Nom = F.Name : F.Close()
+                                      Next
+                                  End Sub
+        Minuteur.Start()
+        Try
+            Action()
+            Application.DoEvents()
+            Threading.Thread.Sleep(60)
+            Application.DoEvents()
+        Finally
+            Minuteur.Dispose()
+        End Try
+        Return Nom
+    End Function
+
+    ''' <summary>A click on a control that has no PerformClick, such as a Label.</summary>
+    Public Sub Clic(ByVal Cible As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Cible, {EventArgs.Empty})
+    End Sub
+
 End Module
