@@ -50,12 +50,17 @@ Partial Public Class FrmPesee
         If ComboProduit.Text = "NOIX DE CAJOUX" Or ComboProduit.Text = "TOURTO DE PALMISTE" Or ComboProduit.Text = "HEVEA" Then
             EnregistrementAnalysesCacao()
         End If
+        If ComboProduit.Text = "CAFE BROUSSE" Then
+            EnregistrementAnalyseCafe()
+        End If
         EnregistrementEmpotage()
         MsgBox("Enregistrement  EXPORT effectue avec succes", MsgBoxStyle.Information)
         ' When the button reads IMPRIMER, the ticket, analysis and loading record are written
         ' again before printing.
         If Btn_Enregistrer.Text = "IMPRIMER" Then
             Enregistrement()
+            ' The weighing is finished: its weighbridge entry is recorded.
+            EnrgEntreePB()
             ' This list of product names is tested on its own and is not the same as the one
             ' above.
             If ComboProduit.Text = "NOIX DE CAJOUX" Or ComboProduit.Text = "HEVEA" Or ComboProduit.Text = "NOIX DE CAJOU EXPORT" Or ComboProduit.Text = "TOURTO DE PALMISTE" Then

@@ -190,7 +190,7 @@ Partial Public Class FrmPesee
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If Not CBool(A_Param) Or Not CBool(A_CreerCli) Then
-            XtraMessageBox.Show("VOUS N'AVEZ PAS LE PROFIL POUR CREER OU MODIFER UN CLIENT", "DalveNix", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            DevExpress.XtraEditors.XtraMessageBox.Show("VOUS N'AVEZ PAS LE PROFIL POUR CREER OU MODIFER UN CLIENT", "DalveNix", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim Frm As New FrmClientListe(FrmClientListe.lstTypeOuverture.AjouterModifier, 0)
             Frm.ShowDialog()
