@@ -3367,7 +3367,6 @@ Partial Class FrmPesee
         Me.btn_VersReglement.TabIndex = 8
         Me.btn_VersReglement.Text = "VersRegl"
         Me.btn_VersReglement.UseVisualStyleBackColor = True
-        Me.btn_VersReglement.Visible = False
         '
         'Button1
         '
@@ -3407,7 +3406,6 @@ Partial Class FrmPesee
         Me.Btn_Imprimer.Text = "IMPRIMER"
         Me.Btn_Imprimer.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Btn_Imprimer.UseVisualStyleBackColor = True
-        Me.Btn_Imprimer.Visible = False
         '
         'Btn_Nouveau
         '

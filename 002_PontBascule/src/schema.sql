@@ -191,7 +191,8 @@ CREATE TABLE PeseeEmpotage (
     Destination TEXT,
     ConteneurA TEXT,
     ConteneurB TEXT,
-    DateEdition DATETIME
+    DateEdition DATETIME,
+    Exportateur TEXT
 );
 CREATE TABLE Entete (
     Dénomitation TEXT,
