@@ -303,13 +303,13 @@ Partial Public Class FrmPesee
 
     'Chargement des combos
     Private Sub spvchargerInterfaces()
-        spbChargerDropDownList(MonDataSet.Tables("Vehicule"), ComboVehicule, "Immatriculation", "Imatriculation")
+        spbChargerDropDownList(MonDataSet.Tables("Vehicule"), ComboVehicule, "Immatriculation", "Immatriculation")
         ComboVehicule.Tag = ""
         ' Every list starts with no selection, so nothing is filled in until a weighing is loaded
         ' or the user picks a value.
         ComboVehicule.SelectedItem = Nothing
 
-        spbChargerDropDownList(MonDataSet.Tables("Remorque"), ComboRemorque, "Immatriculation", "Imatriculation")
+        spbChargerDropDownList(MonDataSet.Tables("Remorque"), ComboRemorque, "Immatriculation", "Immatriculation")
         ComboRemorque.Tag = ""
         ComboRemorque.SelectedItem = Nothing
 
@@ -345,7 +345,7 @@ Partial Public Class FrmPesee
         ComboClient.Tag = ""
         ComboClient.SelectedItem = Nothing
 
-        spbChargerDropDownList(MonDataSet.Tables("Clients"), ComboCodeCli, "Code_Client", "CodeClient")
+        spbChargerDropDownList(MonDataSet.Tables("Clients"), ComboCodeCli, "Code_Client", "Code_Client")
         ComboCodeCli.Tag = ""
         ComboCodeCli.SelectedItem = Nothing
 

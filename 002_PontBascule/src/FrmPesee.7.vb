@@ -155,6 +155,7 @@ Partial Public Class FrmPesee
         spvChargerListeAttente()
         TextBox1.Text = TreeView1.Nodes.Item("Attente").Nodes.Count
         InitialiseSaisie2()
+        spvInitialiserCommandes()
     End Sub
 
     Private Sub Btn_Nouveau_Click(sender As Object, e As EventArgs) Handles Btn_Nouveau.Click
