@@ -462,7 +462,7 @@ Public Class MDIPesee
 
     Private Sub BarButtonItemReediter_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemReediter.ItemClick
         Try
-            Dim F As FrmReedition = New FrmReedition()
+            Dim F As FrmPeseeAdmin = New FrmPeseeAdmin()
             F.ShowDialog()
 
         Catch ex As Exception
