@@ -374,7 +374,7 @@ Partial Public Class FrmPeseeAdmin
         End Try
     End Sub
 
-    Private Sub txtMatieresEtrangeres_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtMatieresEtrangeres_TextChanged(sender As Object, e As EventArgs) Handles txtMicroBrisures.TextChanged, txtParches.TextChanged, txtCerise.TextChanged, txtDemiCerise.TextChanged, txtCoque.TextChanged, txtPeaux.TextChanged, txtMatieresEtrangeres.TextChanged
         Try
             ' The seven waste boxes are summed the same way, and any empty or non-numeric box
             ' keeps the previous value.

@@ -323,6 +323,9 @@ Partial Public Class FrmPeseeAdmin
             ' A failure here skips the three loads that follow. Each of those three is wrapped on
             ' its own, so one failing does not stop the others.
             spvChargerPesee(TextBox2.Text)
+            ' The printed ticket is loaded: it can be corrected, saved and printed again.
+            Btn_Enregistrer.Enabled = True
+            Btn_Imprimer.Visible = True
             Try
                 spvChargerPeseeEmpotage(TextBox2.Text)
             Catch ex As Exception

@@ -1,0 +1,175 @@
+Imports System.Data.OleDb
+
+' The load of REEDITIONS, and the members that neither FrmPeseeAdmin nor FrmPesee holds,
+' written from their callers and names.
+Partial Public Class FrmPeseeAdmin
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the lists as FrmPesee's Form1_Load does, and lists the printed tickets in ComboBox1;
+    ''' choosing one loads it (ComboBox1_SelectedIndexChanged).
+    ''' </summary>
+    Private Sub FrmPeseeAdmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Re-enabled in FrmPesee_FormClosing.
+        MDIPesee.BarButtonItemPesee.Enabled = False
+        Call main()
+        Try
+            TELLATOR_Cnx.Open()
+        Catch ex As Exception
+
+        End Try
+        MonDataSet = New DataSet
+
+        Dim i As Integer = 0
+        Dim line As String
+        Using objReader As New System.IO.StreamReader(Application.StartupPath & "\User.ini")
+            Do While objReader.Peek() <> -1
+                i = i + 1
+                line = objReader.ReadLine()
+                If i = 1 Then ToolStripLabel1.Text = line
+                If i = 2 Then ToolStripLabel2.Text = line
+            Loop
+        End Using
+
+        spvChargerListeAttente()
+        TextBox1.Text = TreeView1.Nodes.Item("Attente").Nodes.Count
+        intTypeOuverture = 0
+
+        spvInitialiserCommandes()
+        spvchargerDonnee()
+        spvchargerInterfaces()
+
+        'les tickets imprimés, à rééditer
+        MonDA = New OleDbDataAdapter("SELECT * FROM Pesee WHERE imprime =true And N_Ticket is not null", TELLATOR_Cnx)
+        MonDA.Fill(MonDataSet, "Imprimes")
+        For Each Ligne As DataRow In MonDataSet.Tables("Imprimes").Rows
+            ComboBox1.Items.Add(Ligne.Item("N_Ticket").ToString)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' No vehicle is chosen yet: capture waits for ComboVehicule_Leave, which enables it.
+    ''' </summary>
+    Private Sub spvInitialiserCommandes()
+        Btn_Capture.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Loads the stuffing of the weighing bvlCode into the export fields; the columns are those
+    ''' that EnregistrementEmpotage writes.
+    ''' </summary>
+    Private Sub spvChargerPeseeEmpotage(ByVal bvlCode As Integer)
+        TextBoxPesee.Text = bvlCode
+        MonDA = New OleDbDataAdapter("SELECT * FROM PeseeEmpotage WHERE CodePesee=?", TELLATOR_Cnx)
+        MonDA.SelectCommand.Parameters.AddWithValue("@CodePesee", bvlCode)
+        Try
+            MonDataSet.Tables("PeseeN2").Clear()
+        Catch ex As Exception
+
+        Finally
+            MonDA.Fill(MonDataSet, "PeseeN2")
+        End Try
+
+        With MonDataSet.Tables("PeseeN2")
+            TextBoxPort.Text = .Rows(0).Item("Port").ToString
+            TextBoxAconier.Text = .Rows(0).Item("Acconier").ToString
+            TextBoxNavire.Text = .Rows(0).Item("Navire").ToString
+            TextBoxDestNavire.Text = .Rows(0).Item("Destination").ToString
+            TextBoxFo.Text = .Rows(0).Item("NumeroFo").ToString
+            TextBoxLivraison.Text = .Rows(0).Item("NumeroLiVraison").ToString
+            TextBoxRecolte.Text = .Rows(0).Item("AnneeRecolte").ToString
+            TextBoxBooking.Text = .Rows(0).Item("NumeroBooking").ToString
+            TextBoxDossier.Text = .Rows(0).Item("NumeroDossier").ToString
+            TextBoxOt.Text = .Rows(0).Item("NumeroOt").ToString
+            TextBoxContA.Text = .Rows(0).Item("ConteneurA").ToString
+            TextBoxContB.Text = .Rows(0).Item("ConteneurB").ToString
+            TextBoxPlombA.Text = .Rows(0).Item("NumeroPlombA").ToString
+            TextBoxPlombB.Text = .Rows(0).Item("NumeroPlombB").ToString
+            TextBoxTareContA.Text = .Rows(0).Item("TareContA").ToString
+            TextBoxTareContB.Text = .Rows(0).Item("TareContB").ToString
+            TextBoxNumLot.Text = .Rows(0).Item("NumeroLot").ToString
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Creates the weighing of the new ticket in TextBoxTicket, not printed, with the analysis and
+    ''' stuffing rows that the saves then update, and puts its CodePesee in TextBoxPesee.
+    ''' </summary>
+    Private Sub Creer_Pesee()
+        MonDA = New OleDbDataAdapter
+        MonDA.InsertCommand = New OleDbCommand("INSERT INTO Pesee (N_Ticket, Campagne, Imprime) VALUES (?, ?, ?)", TELLATOR_Cnx)
+        MonDA.InsertCommand.Parameters.AddWithValue("@N_Ticket", TextBoxTicket.Text)
+        MonDA.InsertCommand.Parameters.AddWithValue("@Campagne", ComboCampagne.Text)
+        MonDA.InsertCommand.Parameters.AddWithValue("@Imprime", False)
+        MonDA.InsertCommand.ExecuteNonQuery()
+
+        Dim Rs As New OleDbCommand("SELECT CodePesee FROM Pesee WHERE N_Ticket=?", TELLATOR_Cnx)
+        Rs.Parameters.AddWithValue("@N_Ticket", TextBoxTicket.Text)
+        Dim RsChr As OleDbDataReader = Rs.ExecuteReader
+        RsChr.Read()
+        TextBoxPesee.Text = RsChr.Item(0).ToString
+        RsChr.Close()
+
+        For Each Table As String In {"PeseeAnalyseCacao", "PeseeAnalyseCafe", "PeseeEmpotage"}
+            MonDA.InsertCommand = New OleDbCommand("INSERT INTO " & Table & " (CodePesee) VALUES (?)", TELLATOR_Cnx)
+            MonDA.InsertCommand.Parameters.AddWithValue("@CodePesee", TextBoxPesee.Text)
+            MonDA.InsertCommand.ExecuteNonQuery()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Marks the weighing printed, so that it leaves the waiting list, and shows its ticket in
+    ''' FrmVisionneuse, filled from the typed DataSet of its product.
+    ''' </summary>
+    Private Sub Btn_Imprimer_Click(sender As Object, e As EventArgs) Handles Btn_Imprimer.Click
+        If TextBoxPesee.Text = "" Then Exit Sub
+
+        MonDA = New OleDbDataAdapter
+        MonDA.UpdateCommand = New OleDbCommand("UPDATE Pesee SET imprime=? WHERE codepesee = ?", TELLATOR_Cnx)
+        MonDA.UpdateCommand.Parameters.AddWithValue("@imprime", True)
+        MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
+        MonDA.UpdateCommand.ExecuteNonQuery()
+
+        Dim Ticket As DataTable
+        If ComboProduit.Text = "CACAO BROUSSE" Then
+            Dim Donnees As New DataSet_Cacao_Br2
+            Call New DataSet_Cacao_Br2TableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Donnees.R_Ticket_DORTEZO)
+            Ticket = Donnees.R_Ticket_DORTEZO
+        ElseIf ComboProduit.Text = "CAFE BROUSSE" Then
+            Dim Donnees As New DataSet_Cafe_Br
+            Call New DataSet_Cafe_BrTableAdapters.R_Ticket_VELVEVIATableAdapter().Fill(Donnees.R_Ticket_VELVEVIA)
+            Ticket = Donnees.R_Ticket_VELVEVIA
+        Else
+            Dim Donnees As New DataSet_Cajou
+            Call New DataSet_CajouTableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Donnees.R_Ticket_DORTEZO)
+            Ticket = Donnees.R_Ticket_DORTEZO
+        End If
+
+        Dim Etat As New Etat_Fournisseur
+        Etat.SetDataSource(Ticket.Select("CodePesee = " & CInt(TextBoxPesee.Text)).CopyToDataTable())
+        Dim Visionneuse As New FrmVisionneuse
+        Visionneuse.CrystalReportViewer1.ReportSource = Etat
+        Visionneuse.Show()
+
+        spvChargerListeAttente()
+        TextBox1.Text = TreeView1.Nodes.Item("Attente").Nodes.Count
+    End Sub
+
+    Private Sub VersReglement()
+        FrmReglement.ShowDialog()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Leaving a bag count, the declared weight, a refaction or the pallet tare recomputes the
+    ''' bags, then the weights.
+    ''' </summary>
+    Private Sub TextBoxSacDeclares_Leave(sender As Object, e As EventArgs) Handles TextBoxSacDeclares.Leave, TextBoxSacDecharges.Leave, TextBoxSacRejetes.Leave, TextBoxPoidsDecl.Leave, TextBoxRefactionHum.Leave, TextBoxRefactionQlte.Leave, TextBoxTarePal.Leave
+        TextBoxSacDecharges_TextChanged(sender, e)
+        TextBoxPoids1_TextChanged(sender, e)
+    End Sub
+
+End Class
