@@ -325,6 +325,7 @@ Partial Public Class FrmPeseeAdmin
             spvChargerPesee(TextBox2.Text)
             ' The printed ticket is loaded: it can be corrected, saved and printed again.
             Btn_Enregistrer.Enabled = True
+            Btn_Imprimer.Enabled = True
             Btn_Imprimer.Visible = True
             Try
                 spvChargerPeseeEmpotage(TextBox2.Text)

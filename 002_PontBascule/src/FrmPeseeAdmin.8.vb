@@ -1,7 +1,9 @@
 Imports System.Data.OleDb
+Imports CrystalDecisions.CrystalReports.Engine
 
-' The load of REEDITIONS, and the members that neither FrmPeseeAdmin nor FrmPesee holds,
-' written from their callers and names.
+' The load of REEDITIONS, and the members that neither FrmPeseeAdmin nor FrmPesee held in the
+' first commit (Creer_Pesee, spvInitialiserCommandes and Btn_Imprimer_Click as FrmPesee.7.vb
+' writes them for the twin).
 Partial Public Class FrmPeseeAdmin
     Inherits System.Windows.Forms.Form
 
@@ -48,10 +50,13 @@ Partial Public Class FrmPeseeAdmin
     End Sub
 
     ''' <summary>
-    ''' No vehicle is chosen yet: capture waits for ComboVehicule_Leave, which enables it.
+    ''' The buttons as a new weighing finds them: capture and new on, printing only once a waiting
+    ''' weighing is loaded.
     ''' </summary>
     Private Sub spvInitialiserCommandes()
-        Btn_Capture.Enabled = False
+        Btn_Capture.Enabled = True
+        Btn_Nouveau.Enabled = True
+        Btn_Imprimer.Enabled = False
     End Sub
 
     ''' <summary>
@@ -92,67 +97,82 @@ Partial Public Class FrmPeseeAdmin
     End Sub
 
     ''' <summary>
-    ''' Creates the weighing of the new ticket in TextBoxTicket, not printed, with the analysis and
-    ''' stuffing rows that the saves then update, and puts its CodePesee in TextBoxPesee.
+    ''' Creates the weighing for the ticket number in TextBoxTicket, with its PeseeAnalyseCacao,
+    ''' PeseeAnalyseCafe and PeseeEmpotage rows, which the saves then UPDATE, and puts its
+    ''' CodePesee in TextBoxPesee.
     ''' </summary>
     Private Sub Creer_Pesee()
         MonDA = New OleDbDataAdapter
-        MonDA.InsertCommand = New OleDbCommand("INSERT INTO Pesee (N_Ticket, Campagne, Imprime) VALUES (?, ?, ?)", TELLATOR_Cnx)
+        MonDA.InsertCommand = New OleDbCommand("INSERT INTO Pesee (N_Ticket, Campagne) VALUES (?, ?)", TELLATOR_Cnx)
         MonDA.InsertCommand.Parameters.AddWithValue("@N_Ticket", TextBoxTicket.Text)
         MonDA.InsertCommand.Parameters.AddWithValue("@Campagne", ComboCampagne.Text)
-        MonDA.InsertCommand.Parameters.AddWithValue("@Imprime", False)
         MonDA.InsertCommand.ExecuteNonQuery()
 
-        Dim Rs As New OleDbCommand("SELECT CodePesee FROM Pesee WHERE N_Ticket=?", TELLATOR_Cnx)
-        Rs.Parameters.AddWithValue("@N_Ticket", TextBoxTicket.Text)
-        Dim RsChr As OleDbDataReader = Rs.ExecuteReader
-        RsChr.Read()
-        TextBoxPesee.Text = RsChr.Item(0).ToString
-        RsChr.Close()
+        Dim Cmd As New OleDbCommand("SELECT CodePesee FROM Pesee WHERE N_Ticket=?", TELLATOR_Cnx)
+        Cmd.Parameters.AddWithValue("@N_Ticket", TextBoxTicket.Text)
+        Dim Lecteur As OleDbDataReader = Cmd.ExecuteReader
+        Lecteur.Read()
+        TextBoxPesee.Text = Lecteur.Item(0).ToString
+        Lecteur.Close()
 
-        For Each Table As String In {"PeseeAnalyseCacao", "PeseeAnalyseCafe", "PeseeEmpotage"}
+        For Each Table As String In New String() {"PeseeAnalyseCacao", "PeseeAnalyseCafe", "PeseeEmpotage"}
             MonDA.InsertCommand = New OleDbCommand("INSERT INTO " & Table & " (CodePesee) VALUES (?)", TELLATOR_Cnx)
-            MonDA.InsertCommand.Parameters.AddWithValue("@CodePesee", TextBoxPesee.Text)
+            MonDA.InsertCommand.Parameters.AddWithValue("@CodePesee", CInt(TextBoxPesee.Text))
             MonDA.InsertCommand.ExecuteNonQuery()
         Next
     End Sub
 
     ''' <summary>
-    ''' Marks the weighing printed, so that it leaves the waiting list, and shows its ticket in
-    ''' FrmVisionneuse, filled from the typed DataSet of its product.
+    ''' Marks the weighing printed, so it leaves the waiting list, and shows its ticket in
+    ''' FrmVisionneuse from the typed DataSet of its product, kept to this weighing's row.
     ''' </summary>
     Private Sub Btn_Imprimer_Click(sender As Object, e As EventArgs) Handles Btn_Imprimer.Click
         If TextBoxPesee.Text = "" Then Exit Sub
-
         MonDA = New OleDbDataAdapter
-        MonDA.UpdateCommand = New OleDbCommand("UPDATE Pesee SET imprime=? WHERE codepesee = ?", TELLATOR_Cnx)
-        MonDA.UpdateCommand.Parameters.AddWithValue("@imprime", True)
+        MonDA.UpdateCommand = New OleDbCommand("UPDATE Pesee SET Imprime=? WHERE codepesee = ?", TELLATOR_Cnx)
+        MonDA.UpdateCommand.Parameters.AddWithValue("@Imprime", True)
         MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
         MonDA.UpdateCommand.ExecuteNonQuery()
 
-        Dim Ticket As DataTable
-        If ComboProduit.Text = "CACAO BROUSSE" Then
-            Dim Donnees As New DataSet_Cacao_Br2
-            Call New DataSet_Cacao_Br2TableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Donnees.R_Ticket_DORTEZO)
-            Ticket = Donnees.R_Ticket_DORTEZO
-        ElseIf ComboProduit.Text = "CAFE BROUSSE" Then
-            Dim Donnees As New DataSet_Cafe_Br
-            Call New DataSet_Cafe_BrTableAdapters.R_Ticket_VELVEVIATableAdapter().Fill(Donnees.R_Ticket_VELVEVIA)
-            Ticket = Donnees.R_Ticket_VELVEVIA
-        Else
-            Dim Donnees As New DataSet_Cajou
-            Call New DataSet_CajouTableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Donnees.R_Ticket_DORTEZO)
-            Ticket = Donnees.R_Ticket_DORTEZO
-        End If
+        Dim Ticket As DataSet
+        Dim Table As DataTable
+        Select Case ComboProduit.Text
+            Case "CACAO BROUSSE"
+                Dim Ds As New DataSet_Cacao_Br2
+                Call New DataSet_Cacao_Br2TableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Ds.R_Ticket_DORTEZO)
+                Ticket = Ds
+                Table = Ds.R_Ticket_DORTEZO
+            Case "CAFE BROUSSE"
+                Dim Ds As New DataSet_Cafe_Br
+                Call New DataSet_Cafe_BrTableAdapters.R_Ticket_VELVEVIATableAdapter().Fill(Ds.R_Ticket_VELVEVIA)
+                Ticket = Ds
+                Table = Ds.R_Ticket_VELVEVIA
+            Case "CACAO EXPORT", "CAFE EXPORT"
+                Dim Ds As New DataSet_Empotage
+                MonDA = New OleDbDataAdapter("SELECT * FROM R_Ticket_EMP WHERE CodePesee=?", TELLATOR_Cnx)
+                MonDA.SelectCommand.Parameters.AddWithValue("@CodePesee", CInt(TextBoxPesee.Text))
+                MonDA.Fill(Ds.R_Ticket_EMP)
+                Ticket = Ds
+                Table = Ds.R_Ticket_EMP
+            Case Else
+                Dim Ds As New DataSet_Cajou
+                Call New DataSet_CajouTableAdapters.R_Ticket_DORTEZOTableAdapter().Fill(Ds.R_Ticket_DORTEZO)
+                Ticket = Ds
+                Table = Ds.R_Ticket_DORTEZO
+        End Select
+        For Each Ligne As DataRow In Table.Select("CodePesee <> " & CInt(TextBoxPesee.Text))
+            Table.Rows.Remove(Ligne)
+        Next
 
-        Dim Etat As New Etat_Fournisseur
-        Etat.SetDataSource(Ticket.Select("CodePesee = " & CInt(TextBoxPesee.Text)).CopyToDataTable())
+        Dim Etat As New ReportDocument
+        Etat.SetDataSource(Ticket)
         Dim Visionneuse As New FrmVisionneuse
         Visionneuse.CrystalReportViewer1.ReportSource = Etat
         Visionneuse.Show()
 
         spvChargerListeAttente()
         TextBox1.Text = TreeView1.Nodes.Item("Attente").Nodes.Count
+        InitialiseSaisie2()
     End Sub
 
     Private Sub VersReglement()
