@@ -1,0 +1,44 @@
+Public Class FrmPeseeAdminTests
+
+    ''' <summary>REEDITIONS opened on a printed cocoa weighing (ticket 252600007) chosen in ComboBox1.</summary>
+    Private Function Reedition() As FrmPeseeAdmin
+        NouvelleBase()
+        Valeur("INSERT INTO Vehicules (Immatriculation) VALUES ('1234AB01')")
+        Valeur("INSERT INTO Pesee (CodePesee, N_Ticket, Campagne, Immatriculation, Produit, Emballage, Poids1, Poids2, imprime) VALUES (7, '252600007', '2025/2026', '1234AB01', '01', 'SAC BROUSSE', 20000, 8000, 1)")
+        Valeur("INSERT INTO PeseeAnalyseCacao (CodePesee, NumeroAnalyse, Grainnage) VALUES (7, 'A12', 98)")
+        Dim Ecran As New FrmPeseeAdmin
+        Ecran.Show()
+        Ecran.ComboBox1.SelectedIndex = Ecran.ComboBox1.Items.IndexOf("252600007")
+        Return Ecran
+    End Function
+
+    <Fact>
+    Public Sub Le_ticket_choisi_se_charge_avec_son_analyse()
+        Dim Ecran = Reedition()
+        Assert.Equal("7", Ecran.TextBoxPesee.Text)
+        Assert.Equal("20000", Ecran.TextBoxPoids1.Text)
+        Assert.Equal("CACAO BROUSSE", Ecran.ComboProduit.Text)
+        Assert.Equal("A12", Ecran.TextBoxNumeroAnalyse.Text)
+        Ecran.Close()
+    End Sub
+
+    <Fact>
+    Public Sub La_correction_enregistree_est_sur_la_pesee()
+        Dim Ecran = Reedition()
+        Ecran.TextBoxPoids2.Text = "7500"
+        Messages(Sub() Ecran.Btn_Enregistrer.PerformClick())
+        Assert.Equal(7500L, CLng(Valeur("SELECT Poids2 FROM Pesee WHERE CodePesee = 7")))
+        Ecran.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Le_ticket_reimprime_se_voit()
+        Dim Ecran = Reedition()
+        Ecran.Btn_Imprimer.PerformClick()
+        Dim Visionneuse = Application.OpenForms.OfType(Of FrmVisionneuse).Last()
+        Assert.Contains("N_Ticket = 252600007", Visionneuse.CrystalReportViewer1.Controls(0).Text)
+        Visionneuse.Close()
+        Ecran.Close()
+    End Sub
+
+End Class
