@@ -345,7 +345,7 @@ Partial Public Class FrmPesee
         ComboClient.Tag = ""
         ComboClient.SelectedItem = Nothing
 
-        spbChargerDropDownList(MonDataSet.Tables("Clients"), ComboCodeCli, "Code_Client", "Code_Client")
+        spbChargerDropDownList(MonDataSet.Tables("Clients"), ComboCodeCli, "Code_Client", "CodeClient")
         ComboCodeCli.Tag = ""
         ComboCodeCli.SelectedItem = Nothing
 

@@ -125,13 +125,13 @@ Partial Public Class FrmPeseeAdmin
 
     'Chargement des combos
     Private Sub spvchargerInterfaces()
-        spbChargerDropDownList(MonDataSet.Tables("Vehicule"), ComboVehicule, "Immatriculation", "Imatriculation")
+        spbChargerDropDownList(MonDataSet.Tables("Vehicule"), ComboVehicule, "Immatriculation", "Immatriculation")
         ComboVehicule.Tag = ""
         ' Every list starts with no selection, so nothing is filled in until a weighing is loaded
         ' or the user picks a value.
         ComboVehicule.SelectedItem = Nothing
 
-        spbChargerDropDownList(MonDataSet.Tables("Remorque"), ComboRemorque, "Immatriculation", "Imatriculation")
+        spbChargerDropDownList(MonDataSet.Tables("Remorque"), ComboRemorque, "Immatriculation", "Immatriculation")
         ComboRemorque.Tag = ""
         ComboRemorque.SelectedItem = Nothing
 
