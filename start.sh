@@ -9,6 +9,8 @@ dotnet build -nologo -v q "stubs/programs/ConfigurationAlbetix/ConfigurationAlbe
 dotnet build -nologo -v q stubs/programs/Capture/Capture.vbproj -o out/capture
 cp out/capture/native/Capture.exe out/app/Capture.exe
 cd out/app
+# Mono's Shell starts a program by its full path only: CheminAPP is this folder's.
+printf '[Chemin]\r\nCheminAPP=%s\r\n' "$PWD" > CheminAPP.ini
 [ -e Pont_be.db ] || sqlite3 Pont_be.db < schema.sql
 export MONO_IOMAP=all LANG=${LANG:-fr_FR.UTF-8}
 if [ -n "$DISPLAY" ]; then exec mono PontBascule.exe; else exec xvfb-run -a mono PontBascule.exe; fi

@@ -488,8 +488,8 @@ Public Class MDIPesee
         Try
 
             ' Shell returns the process ID that Timer1_Tick polls; if the launch throws, procID
-            ' keeps its previous value.
-            procID = Shell(cheminAPP & "\" & "Configuration_ALBETIX SA.exe", AppWinStyle.NormalFocus)
+            ' keeps its previous value. The path is quoted because the tool's name holds a space.
+            procID = Shell("""" & cheminAPP & "\" & "Configuration_ALBETIX SA.exe" & """", AppWinStyle.NormalFocus)
 
             processName = Process.GetProcessesByName("Configuration")
         Catch ex As Exception
