@@ -542,7 +542,7 @@ Partial Class FrmPesee
         Me.Monitor.Location = New System.Drawing.Point(5, 2)
         Me.Monitor.Name = "Monitor"
         Me.Monitor.ReadOnly = True
-        Me.Monitor.Size = New System.Drawing.Size(23, 69)
+        Me.Monitor.Size = New System.Drawing.Size(560, 69)
         Me.Monitor.TabIndex = 11
         Me.Monitor.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '

@@ -31,8 +31,8 @@ Partial Public Class FrmPesee
     End Sub
 
     ''' <summary>
-    ''' The buttons as a new weighing finds them: capture and new on, printing only once a waiting
-    ''' weighing is loaded.
+    ''' The buttons as a new weighing finds them: capture and new on, printing off. A waiting
+    ''' weighing is printed through its save (Btn_Enregistrer reading IMPRIMER).
     ''' </summary>
     Private Sub spvInitialiserCommandes()
         Btn_Capture.Enabled = True
@@ -100,7 +100,6 @@ Partial Public Class FrmPesee
         Label3.BackColor = Color.Orange
         Btn_Enregistrer.Text = "IMPRIMER"
         Btn_Enregistrer.Enabled = True
-        Btn_Imprimer.Enabled = True
         TabAnalyse.Enabled = True
     End Sub
 
@@ -214,7 +213,7 @@ Partial Public Class FrmPesee
             ComboCodeCli.Tag = "OQP"
             ComboCodeCli.DataSource = MonDataSet.Tables("Clients")
             ComboCodeCli.ValueMember = "Code_Client"
-            ComboCodeCli.DisplayMember = "Code_Client"
+            ComboCodeCli.DisplayMember = "CodeClient"
             ComboCodeCli.Tag = ""
             ComboCodeCli.SelectedItem = Nothing
         End If
