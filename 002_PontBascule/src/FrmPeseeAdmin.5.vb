@@ -44,7 +44,7 @@ Partial Public Class FrmPeseeAdmin
         End If
         '==========DESTINATION NAVIRE=========
         If Len(TextBoxDestNavire.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
-            requete = "UPDATE PeseeEmpotage SET Destination=? WHERE codepesee = ?"
+            requete = "UPDATE PeseeEmpotage SET Destination_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
             MonDA.UpdateCommand.Parameters.AddWithValue("@Destination", TextBoxDestNavire.Text.ToString)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
@@ -101,7 +101,7 @@ Partial Public Class FrmPeseeAdmin
 
         '==========CONTENEUR A=========
         If Len(TextBoxContA.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
-            requete = "UPDATE PeseeEmpotage SET ConteneurA=? WHERE codepesee = ?"
+            requete = "UPDATE PeseeEmpotage SET ConteneurA_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
             MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurA", TextBoxContA.Text.ToString)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
@@ -109,7 +109,7 @@ Partial Public Class FrmPeseeAdmin
         End If
         '==========CONTENEUR B=========
         If Len(TextBoxContB.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
-            requete = "UPDATE PeseeEmpotage SET ConteneurB=? WHERE codepesee = ?"
+            requete = "UPDATE PeseeEmpotage SET ConteneurB_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
             MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurB", TextBoxContB.Text.ToString)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
@@ -218,7 +218,7 @@ Partial Public Class FrmPeseeAdmin
 
     End Sub
 #End Region
-    Private Sub TextBoxPoids1_TextChanged(sender As Object, e As EventArgs) Handles TextBoxPoids1.TextChanged, TextBoxPoids2.TextChanged, ComboEmball.TextChanged, TextBoxTarePal.TextChanged, TextBoxRefactionQlte.TextChanged, TextBoxRefactionHum.TextChanged, TextBoxSacAcceptes.TextChanged, ComboPem.TextChanged
+    Private Sub TextBoxPoids1_TextChanged(sender As Object, e As EventArgs) Handles TextBoxPoids1.TextChanged, TextBoxPoids2.TextChanged, ComboEmball.TextChanged, TextBoxTarePal.TextChanged, TextBoxRefactionQlte.TextChanged, TextBoxRefactionHum.TextChanged, TextBoxSacAcceptes.TextChanged, ComboPem.TextChanged, TextBoxTareContA.TextChanged, TextBoxTareContB.TextChanged
         ' Any empty or non-numeric box throws, and the Catch hides it. Boxes written before the
         ' failing step keep their new values, and the rest keep their old ones.
         Try

@@ -188,9 +188,6 @@ CREATE TABLE PeseeEmpotage (
     NomAgent TEXT,
     tra_habillage TEXT,
     AutresTare TEXT,
-    Destination TEXT,
-    ConteneurA TEXT,
-    ConteneurB TEXT,
     DateEdition DATETIME,
     Exportateur TEXT
 );

@@ -1,11 +1,15 @@
 Public Class FrmPeseeAdminTests
 
-    ''' <summary>REEDITIONS opened on a printed cocoa weighing (ticket 252600007) chosen in ComboBox1.</summary>
-    Private Function Reedition() As FrmPeseeAdmin
+    ''' <summary>
+    ''' REEDITIONS opened on a printed cocoa weighing (ticket 252600007) chosen in ComboBox1; with
+    ''' Export, a CACAO EXPORT weighing stuffed for ANVERS in container MSKU1234567 (tare 2200).
+    ''' </summary>
+    Private Function Reedition(Optional ByVal Export As Boolean = False) As FrmPeseeAdmin
         NouvelleBase()
         Valeur("INSERT INTO Vehicules (Immatriculation) VALUES ('1234AB01')")
-        Valeur("INSERT INTO Pesee (CodePesee, N_Ticket, Campagne, Immatriculation, Produit, Emballage, Poids1, Poids2, imprime) VALUES (7, '252600007', '2025/2026', '1234AB01', '01', 'SAC BROUSSE', 20000, 8000, 1)")
+        Valeur("INSERT INTO Pesee (CodePesee, N_Ticket, Campagne, Immatriculation, Produit, Emballage, Poids1, Poids2, imprime) VALUES (7, '252600007', '2025/2026', '1234AB01', '" & If(Export, "03', 'VRAC", "01', 'SAC BROUSSE") & "', 20000, 8000, 1)")
         Valeur("INSERT INTO PeseeAnalyseCacao (CodePesee, NumeroAnalyse, Grainnage) VALUES (7, 'A12', 98)")
+        If Export Then Valeur("INSERT INTO PeseeEmpotage (CodePesee, Destination_Nav, ConteneurA_Nav, TareContA, TareContB) VALUES (7, 'ANVERS', 'MSKU1234567', '2200', '0')")
         Dim Ecran As New FrmPeseeAdmin
         Ecran.Show()
         Ecran.ComboBox1.SelectedIndex = Ecran.ComboBox1.Items.IndexOf("252600007")
@@ -23,11 +27,14 @@ Public Class FrmPeseeAdminTests
     End Sub
 
     <Fact>
-    Public Sub La_correction_enregistree_est_sur_la_pesee()
-        Dim Ecran = Reedition()
-        Ecran.TextBoxPoids2.Text = "7500"
+    Public Sub La_correction_d_un_ticket_export_est_enregistree_et_garde_son_net()
+        Dim Ecran = Reedition(True)
+        Assert.Equal("ANVERS", Ecran.TextBoxDestNavire.Text)
+        Assert.Equal("MSKU1234567", Ecran.TextBoxContA.Text)
+        Ecran.TextBoxDestNavire.Text = "ROTTERDAM"
         Messages(Sub() Ecran.Btn_Enregistrer.PerformClick())
-        Assert.Equal(7500L, CLng(Valeur("SELECT Poids2 FROM Pesee WHERE CodePesee = 7")))
+        Assert.Equal("ROTTERDAM", Valeur("SELECT Destination_Nav FROM PeseeEmpotage WHERE CodePesee = 7"))
+        Assert.Equal(9800L, CLng(Valeur("SELECT PNet FROM Pesee WHERE CodePesee = 7")))
         Ecran.Close()
     End Sub
 
