@@ -54,6 +54,8 @@ Public Class FrmReglement
         MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", ComboBox1.SelectedValue)
         MonDA.UpdateCommand.ExecuteNonQuery()
         MsgBox("Règlement enregistré", MsgBoxStyle.Information, "Règlement")
+        ' The list is read again, so that a ticket chosen anew shows what was stored.
+        FrmReglement_Load(sender, e)
     End Sub
 #End Region
 

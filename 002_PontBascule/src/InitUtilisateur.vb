@@ -36,8 +36,12 @@ Public Class InitUtilisateur
             MonDA.InsertCommand.Parameters.AddWithValue("@question", TextBox3.Text)
             MonDA.InsertCommand.Parameters.AddWithValue("@reponse", TextBox4.Text)
             MonDA.InsertCommand.Parameters.AddWithValue("@legroupe", ComboBox1.Text)
-            MonDA.InsertCommand.ExecuteNonQuery()
-            MsgBox("Le compte " & TextBox1.Text & " est créé", MsgBoxStyle.Information, "Nouvel utilisateur")
+            Try
+                MonDA.InsertCommand.ExecuteNonQuery()
+                MsgBox("Le compte " & TextBox1.Text & " est créé", MsgBoxStyle.Information, "Nouvel utilisateur")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         Else
             MsgBox("Vous avez mal renseigné les champs", MsgBoxStyle.Critical, "Nouvel utilisateur")
         End If

@@ -373,7 +373,7 @@ SELECT Pesee.CodePesee, Pesee.CodeUsine, Pesee.Barcode, Pesee.Campagne, Pesee.Im
        PeseeAnalyseCacao.Grade, PeseeAnalyseCacao.Conformite, PeseeAnalyseCacao.Acceptation,
        Entete.Dénomitation, Entete.BoitePostale, Entete.Téléphone, Entete.Fax, Entete.email, Entete.Logo,
        Entete.Basdepage, Produits.codeproduit, Produits.Label, Fournisseurs.CodeFournisseur,
-       Fournisseurs.IdFournisseur, Fournisseurs.Selection, Fournisseurs.[Raison Sociale] AS Raison_Sociale,
+       Fournisseurs.IdFournisseur, Fournisseurs.Selection, Fournisseurs.[Raison Sociale],
        Fournisseurs.Adresse, Fournisseurs.Tel, Fournisseurs.DEPARTEMENT, Fournisseurs.N_CC,
        Fournisseurs.Ville, Fournisseurs.Agrement, Fournisseurs.Code_CCC, Clients.Code_Client,
        Clients.nomclient, Exportateurs.Id_Exportateur, Exportateurs.Localisation, Exportateurs.NomLong,
@@ -532,6 +532,8 @@ LEFT JOIN Exportateurs ON Exportateurs.CodeExp = Pesee.Exportateur;
 -- Seed rows. AnneeEnCours 0 lets the first start set the current campaign.
 INSERT INTO Compteur (NomTable, AnneeEnCours, DerniereValeur) VALUES ('Pesee', 0, 0);
 INSERT INTO Profils VALUES ('ADMIN', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1);
+-- The other profiles that the accounts are offered, with no right until DROITS ACCES grants them.
+INSERT INTO Profils (profil) VALUES ('GES'), ('PES');
 INSERT INTO `user` (nomut, motpasse, question, reponse, legroupe) VALUES ('ADMIN', 'ADMIN', 'ADMIN', 'ADMIN', 'ADMIN');
 -- GESTION UTILISATEUR reads the status of the last connection.
 INSERT INTO etatconnexion (nomut, EdStatut) VALUES ('ADMIN', 'ADMIN');

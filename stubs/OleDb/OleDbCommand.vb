@@ -3,7 +3,8 @@
 ' which SQLite lacks. The ? placeholders are bound by position; parameter names are not used.
 ' A text value bound to a date, number or Yes/No column is converted with the current culture,
 ' as Jet converts the text parameters of the screens (dates such as 25/12/2026 14:30:00, numbers
-' such as 7,5 or 15 200), and dates are stored as ISO text.
+' such as 7,5 or 15 200), and dates are stored as ISO text; a text that its column can't hold is
+' refused, as Jet refuses it. As in Jet, text compares without regard to case.
 Imports System.Data.Common
 Imports System.Globalization
 Imports System.Text.RegularExpressions
@@ -24,6 +25,8 @@ Namespace Global.System.Data.OleDb
         Private Shared ReadOnly TableDeLaRequete As New Regex("\b(?:update|into|from)\s+[\[`]?([\w°]+)", RegexOptions.IgnoreCase)
         Private Shared ReadOnly Insertion As New Regex("^\s*insert\s+into\s+[^(]+\(([^)]*)\)\s*values\s*\(([^)]*)\)", RegexOptions.IgnoreCase)
         Private Shared ReadOnly DeleteEtoile As New Regex("^(\s*delete)\s+\*\s+(from\b)", RegexOptions.IgnoreCase)
+        ' A ? or a text that something is compared with (or set to).
+        Private Shared ReadOnly Compare As New Regex("((?:=|<>|<=|>=|<|>)\s*)(\?|'(?:[^']|'')*')")
 
         Public Sub New()
         End Sub
@@ -149,7 +152,7 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException(methode & " requires an open and available Connection. The connection's current state is closed.")
             End If
             Dim sql As String = DeleteEtoile.Replace(_commandText, "$1 $2")
-            Dim c As New SqliteCommand(sql, _connection.Sqlite)
+            Dim c As New SqliteCommand(Compare.Replace(sql, "$1$2 COLLATE NOCASE"), _connection.Sqlite)
             If _transaction IsNot Nothing Then c.Transaction = _transaction.Sqlite
             Dim colonnes As List(Of String) = ColonnesDesParametres(sql)
             Dim m As Match = TableDeLaRequete.Match(sql)
@@ -186,7 +189,8 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Converts a text to the type declared for its column, read with the current culture.
-        ''' A text that does not read as that type is kept as it is.
+        ''' A text that does not read as that type, or a whole number beyond an Access Long in an
+        ''' INTEGER column, is refused as Jet refuses it; an empty text is kept as it is.
         ''' </summary>
         Private Shared Function TexteVersColonne(texte As String, typeColonne As String) As Object
             Dim culture As CultureInfo = CultureInfo.CurrentCulture
@@ -203,11 +207,15 @@ Namespace Global.System.Data.OleDb
                 ' Spaces are taken as thousands separators ("15 200").
                 Dim chiffres As String = texte.Replace(" ", "").Replace(ChrW(&HA0), "").Replace(ChrW(&H202F), "")
                 If chiffres <> "" AndAlso Double.TryParse(chiffres, NumberStyles.Float, culture, n) Then
+                    If typeColonne.Contains("INT") AndAlso (n < Integer.MinValue OrElse n > Integer.MaxValue) Then Throw New OverflowException("Overflow")
                     If n = Math.Truncate(n) AndAlso Math.Abs(n) < Long.MaxValue Then Return CLng(n)
                     Return n
                 End If
+            Else
+                Return texte
             End If
-            Return texte
+            If texte.Trim() = "" Then Return texte
+            Throw New InvalidCastException("Data type mismatch in criteria expression.")
         End Function
     End Class
 

@@ -26,20 +26,47 @@ Public Class EcransTests
         Messages(Sub() Ecran.Button1.PerformClick())
         Assert.Equal(850L, Valeur("SELECT PrixduJour FROM Pesee WHERE CodePesee = 7"))
         Assert.Equal(1020000L, Valeur("SELECT MontantPaye FROM Pesee WHERE CodePesee = 7"))
+        Ecran.ComboBox1.SelectedIndex = -1
+        Ecran.ComboBox1.SelectedIndex = 0
+        Assert.Equal("850", Ecran.TextBoxPrix.Text)
         Ecran.Close()
+    End Sub
+
+    <Fact>
+    Public Sub La_base_refuse_ce_qu_une_colonne_ne_tient_pas_et_compare_le_texte_sans_casse()
+        NouvelleBase()
+        Dim Usine As New Entete
+        Usine.Show()
+        Usine.TextBox1.Text = "USINE" : Usine.TextBox2.Text = "BP 1" : Usine.TextBox3.Text = "+225 34 71 23 45"
+        Assert.Equal({"Overflow"}, Messages(Sub() Usine.btEnregistrer.PerformClick()))
+        Usine.Close()
+        Dim Liste As New FrmEmballageListe(FrmEmballageListe.lstTypeOuverture.AjouterModifier, "")
+        Liste.Show()
+        Liste.TextBox1.Text = "ZZ" : Liste.TextBox2.Text = "abc"
+        Assert.Equal({"Data type mismatch in criteria expression."}, Messages(Sub() Liste.btAjouter.PerformClick()))
+        Liste.Close()
+        Assert.Equal(0L, Valeur("SELECT (SELECT COUNT(*) FROM Entete) + (SELECT COUNT(*) FROM Emballages WHERE Emballage = 'ZZ')"))
+
+        Valeur("INSERT INTO `user` (nomut, motpasse) VALUES ('KOUAME', 'secret')")
+        Dim Compte As New ModifUtilisateur
+        Compte.Show()
+        Compte.TextBox1.Text = "kouame" : Compte.TextBox2.Text = "secret" : Compte.TextBox3.Text = "Chien ?" : Compte.TextBox4.Text = "REX"
+        Messages(Sub() Compte.Button7.PerformClick())
+        Assert.Equal("REX", Valeur("SELECT reponse FROM `user` WHERE nomut = 'KOUAME'"))
+        Compte.Close()
     End Sub
 
     <Fact>
     Public Sub Un_droit_decoche_est_stocke_pour_ce_profil_seul()
         NouvelleBase()
-        Valeur("INSERT INTO Profils VALUES ('PES', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)")
+        Valeur("UPDATE Profils SET Pesee = 1, stat = 1 WHERE profil = 'PES'")
         Dim Ecran As New FrmAcces
         Ecran.Show()
         Ecran.ComboBox1.SelectedValue = "PES"
         Assert.True(Ecran.CheckBox3.Checked)
         Ecran.CheckBox3.Checked = False
         Messages(Sub() Ecran.Button1.PerformClick())
-        Assert.Equal("PES", Valeur("SELECT group_concat(profil) FROM Profils WHERE stat = 0"))
+        Assert.Equal("ADMIN", Valeur("SELECT group_concat(profil) FROM Profils WHERE stat = 1"))
         Assert.True(Valeur("SELECT Pesee FROM Profils WHERE profil = 'PES'"))
         Ecran.Close()
     End Sub
