@@ -26,7 +26,7 @@ Namespace Global.System.Data.OleDb
         Private Shared ReadOnly Insertion As New Regex("^\s*insert\s+into\s+[^(]+\(([^)]*)\)\s*values\s*\(([^)]*)\)", RegexOptions.IgnoreCase)
         Private Shared ReadOnly DeleteEtoile As New Regex("^(\s*delete)\s+\*\s+(from\b)", RegexOptions.IgnoreCase)
         ' A ? or a text that something is compared with (or set to).
-        Private Shared ReadOnly Compare As New Regex("((?:=|<>|<=|>=|<|>)\s*)(\?|'(?:[^']|'')*')")
+        Private Shared ReadOnly Comparaison As New Regex("((?:=|<>|<=|>=|<|>)\s*)(\?|'(?:[^']|'')*')")
 
         Public Sub New()
         End Sub
@@ -152,7 +152,7 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException(methode & " requires an open and available Connection. The connection's current state is closed.")
             End If
             Dim sql As String = DeleteEtoile.Replace(_commandText, "$1 $2")
-            Dim c As New SqliteCommand(Compare.Replace(sql, "$1$2 COLLATE NOCASE"), _connection.Sqlite)
+            Dim c As New SqliteCommand(Comparaison.Replace(sql, "$1$2 COLLATE NOCASE"), _connection.Sqlite)
             If _transaction IsNot Nothing Then c.Transaction = _transaction.Sqlite
             Dim colonnes As List(Of String) = ColonnesDesParametres(sql)
             Dim m As Match = TableDeLaRequete.Match(sql)
