@@ -29,8 +29,9 @@ Public Class AdminLight
 
         MaxEnreg = MonDataSet.Tables("Pesée").Rows.Count
         If MaxEnreg <> 0 Then
-            ' Index of the last row; it stays valid in PeseeN2 because that query returns every
-            ' row of the first one, and possibly more.
+            ' Index of the last row of the printed tickets; it is only valid in the Pesée table,
+            ' since PeseeN2 may hold other rows in a different order. The row is taken once:
+            ' showing its number reloads it through spvChargerReedition, which sets i to 0.
             i = MaxEnreg - 1
             MonDA = New OleDb.OleDbDataAdapter("SELECT * FROM Pesee where N_Ticket is not null", TELLATOR_Cnx)
             Try
@@ -40,9 +41,9 @@ Public Class AdminLight
                 'Erreur soulevée si la table n'existe pas!
                 MonDA.Fill(MonDataSet, "PeseeN2")
             End Try
-            With MonDataSet.Tables("PeseeN2")
-                ComboBox1.Text = .Rows(i)("N_Ticket") 'Utilisez la bonne casse pour le nom du champ!
-                TextBox6.Text = .Rows(i)("codepesee")
+            With MonDataSet.Tables("Pesée").Rows(i)
+                ComboBox1.Text = .Item("N_Ticket") 'Utilisez la bonne casse pour le nom du champ!
+                TextBox6.Text = .Item("codepesee")
 
             End With
         Else
@@ -57,6 +58,7 @@ Public Class AdminLight
             Try
                 Call spvChargerReedition()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "DALVENIX")
             End Try
         End If
     End Sub
