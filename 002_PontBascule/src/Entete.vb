@@ -145,15 +145,18 @@ Public Class Entete
             Try
                 Dim maphoto As Bitmap = New Bitmap(dialogue.FileName)
 
+                Dim ancienneImage As Image = PictureBox1.Image
                 PictureBox1.Image = maphoto
+                If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
                 PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
         End If
 
         ' A cancelled dialog leaves FileName empty, which keeps the previous path. A chosen file's
-        ' path is kept even if the image failed to load.
+        ' path is kept only when the image loaded.
         strChemCheque = dialogue.FileName 'On récupère le chemin d’accès
         If Not String.IsNullOrEmpty(strChemCheque) Then
             TextBox6.Text = strChemCheque
