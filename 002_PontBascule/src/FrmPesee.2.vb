@@ -103,13 +103,14 @@ Partial Public Class FrmPesee
 
         Dim i As Integer = 0
         Dim line As String
-        Dim objReader As New System.IO.StreamReader(Application.StartupPath & "\User.ini")
-        Do While objReader.Peek() <> -1
-            i = i + 1
-            line = objReader.ReadLine()
-            If i = 1 Then ToolStripLabel1.Text = line
-            If i = 2 Then ToolStripLabel2.Text = line
-        Loop
+        Using objReader As New System.IO.StreamReader(Application.StartupPath & "\User.ini")
+            Do While objReader.Peek() <> -1
+                i = i + 1
+                line = objReader.ReadLine()
+                If i = 1 Then ToolStripLabel1.Text = line
+                If i = 2 Then ToolStripLabel2.Text = line
+            Loop
+        End Using
 
         spvChargerListeAttente()
         ' The root node is named "ATTENTE". TreeNodeCollection key lookup ignores case, so
