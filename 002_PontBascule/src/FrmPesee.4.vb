@@ -47,7 +47,7 @@ Partial Public Class FrmPesee
         Enregistrement()
         ' The quality analysis is saved only for the product names listed here. The names must
         ' match the combo text exactly, case included.
-        If ComboProduit.Text = "NOIX DE CAJOUX" Or ComboProduit.Text = "TOURTO DE PALMISTE" Or ComboProduit.Text = "HEVEA" Then
+        If ComboProduit.Text = "NOIX DE CAJOUX" Or ComboProduit.Text = "TOURTO DE PALMISTE" Or ComboProduit.Text = "HEVEA" Or ComboProduit.Text = "NOIX DE CAJOU EXPORT" Then
             EnregistrementAnalysesCacao()
         End If
         If ComboProduit.Text = "CAFE BROUSSE" Then
@@ -61,8 +61,7 @@ Partial Public Class FrmPesee
             Enregistrement()
             ' The weighing is finished: its weighbridge entry is recorded.
             EnrgEntreePB()
-            ' This list of product names is tested on its own and is not the same as the one
-            ' above.
+            ' The same products as above get their analysis written again.
             If ComboProduit.Text = "NOIX DE CAJOUX" Or ComboProduit.Text = "HEVEA" Or ComboProduit.Text = "NOIX DE CAJOU EXPORT" Or ComboProduit.Text = "TOURTO DE PALMISTE" Then
                 EnregistrementAnalysesCacao()
             End If
