@@ -19,9 +19,13 @@ Partial Public Class FrmPeseeAdmin
         ' Zero means no helper process was recorded, and nothing is killed in that case.
         If ProcId <> 0 Then
             ' Kill ends the process at once without letting it close or save. If no process with
-            ' this id is still running, GetProcessById throws an ArgumentException, which is not
-            ' caught here and would surface while the form is closing.
-            Process.GetProcessById(ProcId).Kill()
+            ' this id is still running, GetProcessById throws an ArgumentException, which is
+            ' caught here so the form still closes.
+            Try
+                Process.GetProcessById(ProcId).Kill()
+            Catch ex As ArgumentException
+            Catch ex As InvalidOperationException
+            End Try
         End If
     End Sub
 
