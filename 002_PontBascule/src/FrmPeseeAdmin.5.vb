@@ -227,13 +227,13 @@ Partial Public Class FrmPeseeAdmin
             ''Calcul et affichage du poids de la tare emballage
             TextBoxTareEmb.Text = Math.Round(CDec(TextBoxSacAcceptes.Text) * CDec(ComboPem.Text))
             ''calcul et affichage du Poids net
-            TextBoxPoidsNet.Text = Math.Round(CDec(TextBoxPoidsBrut.Text) - CDec(TextBoxTareEmb.Text) - CDec(TextBoxTarePal.Text) - CDec(TextBoxTareContA.Text) - CDec(TextBoxTareContB.Text))
+            TextBoxPoidsNet.Text = Math.Round(CDec(TextBoxPoidsBrut.Text) - CDec(TextBoxTareEmb.Text) - CDec(TextBoxTarePal.Text) - If(Len(TextBoxTareContA.Text) = 0, 0D, CDec(TextBoxTareContA.Text)) - If(Len(TextBoxTareContB.Text) = 0, 0D, CDec(TextBoxTareContB.Text)))
             ''calcul et affichage de la refaction
             TextBoxRefaction.Text = Math.Round(CDec(TextBoxRefactionHum.Text) + CDec(TextBoxRefactionQlte.Text))
             ''cACUL poids net accepte
 
 
-            TextBoxPoidsNetAccepte.Text = Format(Math.Round(CDec(TextBoxPoidsNet.Text) - CDec(TextBoxRefaction.Text)), "## ###")
+            TextBoxPoidsNetAccepte.Text = Format(Math.Round(CDec(TextBoxPoidsNet.Text) - CDec(TextBoxRefaction.Text)), "## ##0")
             ''AFFECTATION de la conformité
 
             If TextBoxRefaction.Text > 0 And TextBoxPoidsNetAccepte.Text > 0 Then
@@ -335,6 +335,7 @@ Partial Public Class FrmPeseeAdmin
         drFind = cmdFind.ExecuteReader
         drFind.Read()
         count = CInt(drFind(0))
+        drFind.Close()
         ' An empty plate is never inserted. A plate not found in vehicules is added once and then
         ' listed with the others.
         If count = 0 And ComboVehicule.Text <> vbNullString Then
