@@ -22,6 +22,8 @@ Partial Public Class FrmPeseeAdmin
         ' COUNT(*) always returns exactly one row, so a single Read before taking column 0 is
         ' enough.
         n = RsChr.Item(0)
+        RsChr.Close()
+        Rs.Dispose()
         ' An empty box inserts nothing. And evaluates both sides, but neither side has side
         ' effects.
         If (n = 0) And (ComboProvenance.Text <> vbNullString) Then
@@ -58,6 +60,7 @@ Partial Public Class FrmPeseeAdmin
         RsChr = Rs.ExecuteReader
         RsChr.Read()
         n = RsChr.Item(0)
+        RsChr.Close()
         If (n = 0) And (ComboDestination.Text <> vbNullString) Then
             MonDA = New OleDbDataAdapter
             Sql = "INSERT INTO Localites (Localité) VALUES (?)"
@@ -112,9 +115,10 @@ Partial Public Class FrmPeseeAdmin
     ''' moved focus.
     ''' </summary>
     Private Sub VerifieSaisie()
-        ' Text is compared with 0 as a number, so "0" and "0,0" both count as zero, while empty or
-        ' non-numeric text raises InvalidCastException before any field is checked.
-        If Me.TextBoxPoids1.Text = 0 Then
+        ' Text is read as a number, so "0" and "0,0" both count as zero, and empty or
+        ' non-numeric text is treated as no weight.
+        Dim poids As Double
+        If Not Double.TryParse(Me.TextBoxPoids1.Text, poids) OrElse poids = 0 Then
             Me.ErrorProvider1.SetError(Btn_Capture, "Rien à valider, faites une capture")
             Btn_Capture.Focus()
 
@@ -200,6 +204,7 @@ Partial Public Class FrmPeseeAdmin
         RsChr = Rs.ExecuteReader
         RsChr.Read()
         n = RsChr.Item(0)
+        RsChr.Close()
         If (n = 0) And (ComboRemorque.Text <> vbNullString) Then
             MonDA = New OleDbDataAdapter
             Sql = "INSERT INTO vehicules (Immatriculation) VALUES (?)"
@@ -231,6 +236,7 @@ Partial Public Class FrmPeseeAdmin
         RsChr = Rs.ExecuteReader
         RsChr.Read()
         n = RsChr.Item(0)
+        RsChr.Close()
         If (n = 0) And (ComboTransporteur.Text <> vbNullString) Then
             MonDA = New OleDbDataAdapter
             Sql = "INSERT INTO Transporteurs (idTransporteur) VALUES (?)"
