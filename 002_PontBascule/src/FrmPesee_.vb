@@ -33,7 +33,9 @@ Partial Public Class FrmPesee
                 ' A missing or unreadable image file is ignored, and PicRetour keeps whatever
                 ' picture it showed before.
                 Using image As Stream = File.OpenRead(Application.StartupPath + "\Cabosse4.jpg")
-                    Me.PicRetour.Image = Bitmap.FromStream(image)
+                    Using src As Bitmap = New Bitmap(image)
+                        Me.PicRetour.Image = New Bitmap(src)
+                    End Using
                 End Using
 
             Catch ex As Exception
@@ -54,7 +56,9 @@ Partial Public Class FrmPesee
                 Me.ComboEmball.SelectedValue = 8
                 Try
                     Using image As Stream = File.OpenRead(Application.StartupPath + "\Graine3.jpg")
-                        PicRetour.Image = Bitmap.FromStream(image)
+                        Using src As Bitmap = New Bitmap(image)
+                            PicRetour.Image = New Bitmap(src)
+                        End Using
                     End Using
 
                 Catch ex As Exception
@@ -281,6 +285,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboChauffeur.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
@@ -318,6 +323,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboProvenance.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
@@ -354,6 +360,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboDestination.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
@@ -529,6 +536,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboRemorque.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
@@ -563,6 +571,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboTransporteur.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
