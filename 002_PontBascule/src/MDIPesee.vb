@@ -110,7 +110,7 @@ Public Class MDIPesee
     Private Sub MDIPesee_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' For these two label values, the Capture processes are left running and End is not
         ' reached.
-        If Me.ToolStripLabel1.Text = "ADMIN" Or Me.ToolStripLabel1.Text = "GES" Then
+        If Me.ToolStripLabel1.Text.Trim(" "c, "|"c) = "ADMIN" Or Me.ToolStripLabel1.Text.Trim(" "c, "|"c) = "GES" Then
             Exit Sub
         End If
         Dim processName() As Process
@@ -162,6 +162,7 @@ Public Class MDIPesee
                 ToolStripLabel2.Text = valtxt
             End If
         Loop
+        F_INICorps.Close()
         '//******************************************************************************************************
         Dim ChSQL As String = ""
         Dim mois As Integer = DateTime.Now.Month
