@@ -60,7 +60,7 @@ Public Class ModifUtilisateur
                 MonDA.UpdateCommand.Parameters.AddWithValue("@ancienMotpasse", TextBox2.Text)
                 Test = MonDA.UpdateCommand.ExecuteNonQuery
             Catch ex As Exception
-                MsgBox("TOUS LES CHAMPS NE SONT PAS REMPLIS")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "changement de mots de passe")
                 Return
 
 
@@ -85,6 +85,7 @@ Public Class ModifUtilisateur
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         If TextBox3.Text <> "" And TextBox4.Text <> "" Then
+            Dim Test As Integer = 0
             Dim cmd As String = ""
 
             Try
@@ -103,7 +104,7 @@ Public Class ModifUtilisateur
                 MonDA.UpdateCommand.Parameters.AddWithValue("@reponse", TextBox4.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@nomut", TextBox1.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@motpasse", TextBox2.Text)
-                MonDA.UpdateCommand.ExecuteNonQuery()
+                Test = MonDA.UpdateCommand.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("TOUS LES CHAMPS NE SONT PAS REMPLIS")
                 Return
@@ -112,7 +113,11 @@ Public Class ModifUtilisateur
             Finally
             End Try
             Me.Refresh()
-            MsgBox("La question/réponse à bien était modifié", MsgBoxStyle.Information, "Changement Question/Réponse")
+            If Test > 0 Then
+                MsgBox("La question/réponse à bien était modifié", MsgBoxStyle.Information, "Changement Question/Réponse")
+            Else
+                MsgBox("Nom d'utilisateur ou mot de passe incorrect!", MsgBoxStyle.Critical, "Changement Question/Réponse")
+            End If
 
 
         Else
@@ -122,6 +127,8 @@ Public Class ModifUtilisateur
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Label7.Text = "Supprimer Compte"
+        Timer1.Stop()
+        Timer2.Stop()
         If Me.Width <= 250 Then
             Timer1.Interval = 1
             Timer1.Start()
@@ -149,6 +156,7 @@ Public Class ModifUtilisateur
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If TextBox1.Text <> "" And TextBox2.Text <> "" Then
+            Dim Test As Integer = 0
             Dim cmd As String = ""
 
             Try
@@ -165,7 +173,7 @@ Public Class ModifUtilisateur
                 MonDA.UpdateCommand = New OleDbCommand(cmd, TELLATOR_Cnx)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@nomut", TextBox1.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@motpasse", TextBox2.Text)
-                MonDA.UpdateCommand.ExecuteNonQuery()
+                Test = MonDA.UpdateCommand.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("TOUS LES CHAMPS NE SONT PAS REMPLIS")
                 Return
@@ -174,7 +182,11 @@ Public Class ModifUtilisateur
             Finally
             End Try
             Me.Refresh()
-            MsgBox("Suppression effectuee", MsgBoxStyle.Information, "Suppression")
+            If Test > 0 Then
+                MsgBox("Suppression effectuee", MsgBoxStyle.Information, "Suppression")
+            Else
+                MsgBox("Nom d'utilisateur ou mot de passe incorrect!", MsgBoxStyle.Critical, "Suppression")
+            End If
 
 
         Else
@@ -200,6 +212,8 @@ Public Class ModifUtilisateur
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Label7.Text = "Modifier MDP"
+        Timer1.Stop()
+        Timer2.Stop()
         If Me.Width <= 250 Then
             Timer1.Interval = 1
             Timer1.Start()
@@ -234,6 +248,8 @@ Public Class ModifUtilisateur
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Label7.Text = "Modifier Question/Reponse"
+        Timer1.Stop()
+        Timer2.Stop()
         If Me.Width <= 250 Then
             Timer1.Interval = 1
             Timer1.Start()
