@@ -414,7 +414,7 @@ Partial Public Class FrmPeseeAdmin
 
 
         'exportateur
-        If Len(ComboExportateur.SelectedIndex) <> 0 And TextBoxPesee.Text <> "" Then
+        If ComboExportateur.SelectedIndex <> -1 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET Exportateur=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
             ' The value written comes from ComboCodeExp.SelectedValue, not from ComboExportateur.
