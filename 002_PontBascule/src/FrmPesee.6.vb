@@ -362,7 +362,7 @@ Partial Public Class FrmPesee
             TextBoxRefaction.Text = Math.Round(CDec(TextBoxRefactionHum.Text) + CDec(TextBoxRefactionQlte.Text))
             ' Accepted net is the net minus total refaction, each rounded half-to-even. For
             ' example, 17 848 − 12 = 17 836.
-            TextBoxPoidsNetAccepte.Text = Format(Math.Round(CDec(TextBoxPoidsNet.Text) - CDec(TextBoxRefaction.Text)), "## ###")
+            TextBoxPoidsNetAccepte.Text = Format(Math.Round(CDec(TextBoxPoidsNet.Text) - CDec(TextBoxRefaction.Text)), "## ##0")
             ' The status is filled only when a refaction exists and the accepted net is above
             ' zero. Otherwise both combos are cleared, so an accepted weighing without refaction
             ' gets no status from here.
