@@ -836,8 +836,7 @@ Partial Public Class FrmPeseeAdmin
     End Sub
     ''' <summary>
     ''' Resets the form to the first-weighing state. Numeric boxes get 0 rather than empty text
-    ''' because VerifieSaisie reads TextBoxPoids1 with CDbl, and the waste sum reads its boxes with
-    ''' CDec. Both throw on empty text.
+    ''' because the waste sum reads its boxes with CDec, which throws on empty text.
     ''' </summary>
     Public Sub InitialiseSaisie2()
         Label3.Text = "1ere Pesee"

@@ -106,8 +106,7 @@ Partial Public Class FrmPesee
     End Sub
     ''' <summary>
     ''' Resets the form to the first-weighing state. Numeric boxes get 0 rather than empty text
-    ''' because VerifieSaisie reads TextBoxPoids1 with CDbl, and the waste sum reads its boxes with
-    ''' CDec. Both throw on empty text.
+    ''' because the waste sum reads its boxes with CDec, which throws on empty text.
     ''' </summary>
     Public Sub InitialiseSaisie2()
         Label3.Text = "1ere Pesee"
@@ -439,9 +438,10 @@ Partial Public Class FrmPesee
     ''' </summary>
     Private Sub VerifieSaisie()
 
-        ' CDbl throws if the text is empty or not numeric. A first weight of 0 means no capture
+        ' Empty or non-numeric text counts as no weight. A first weight of 0 means no capture
         ' was made, so the error is attached to the capture button.
-        If CDbl(TextBoxPoids1.Text) = 0 Then
+        Dim poids As Double
+        If Not Double.TryParse(TextBoxPoids1.Text, poids) OrElse poids = 0 Then
             ErrorProvider1.SetError(Btn_Capture, "Rien à valider, faites une capture")
             Btn_Capture.Focus()
             Exit Sub
