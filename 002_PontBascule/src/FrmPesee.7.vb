@@ -286,6 +286,7 @@ Partial Public Class FrmPesee
         drFind = cmdFind.ExecuteReader
         drFind.Read()
         count = CInt(drFind(0))
+        drFind.Close()
         If count = 0 And ComboVehicule.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter()
             insert = "INSERT INTO vehicules (Immatriculation) VALUES (?)"

@@ -767,7 +767,9 @@ Partial Public Class FrmPeseeAdmin
                 ' A missing or unreadable image file is ignored, and PicRetour keeps whatever
                 ' picture it showed before.
                 Using image As Stream = File.OpenRead(Application.StartupPath + "\Cabosse4.jpg")
-                    Me.PicRetour.Image = Bitmap.FromStream(image)
+                    Using src As Bitmap = New Bitmap(image)
+                        Me.PicRetour.Image = New Bitmap(src)
+                    End Using
                 End Using
 
             Catch ex As Exception
@@ -788,7 +790,9 @@ Partial Public Class FrmPeseeAdmin
                 Me.ComboEmball.SelectedValue = 8
                 Try
                     Using image As Stream = File.OpenRead(Application.StartupPath + "\Graine3.jpg")
-                        PicRetour.Image = Bitmap.FromStream(image)
+                        Using src As Bitmap = New Bitmap(image)
+                            PicRetour.Image = New Bitmap(src)
+                        End Using
                     End Using
 
                 Catch ex As Exception
@@ -990,6 +994,7 @@ Partial Public Class FrmPeseeAdmin
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        TELLATOR_Cnx_OleDbDataReader5.Close()
 
         If NBChauffeur = 0 And ComboChauffeur.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
