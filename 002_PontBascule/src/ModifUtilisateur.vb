@@ -106,7 +106,7 @@ Public Class ModifUtilisateur
                 MonDA.UpdateCommand.Parameters.AddWithValue("@motpasse", TextBox2.Text)
                 Test = MonDA.UpdateCommand.ExecuteNonQuery()
             Catch ex As Exception
-                MsgBox("TOUS LES CHAMPS NE SONT PAS REMPLIS")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Changement Question/Réponse")
                 Return
 
 
@@ -175,7 +175,7 @@ Public Class ModifUtilisateur
                 MonDA.UpdateCommand.Parameters.AddWithValue("@motpasse", TextBox2.Text)
                 Test = MonDA.UpdateCommand.ExecuteNonQuery()
             Catch ex As Exception
-                MsgBox("TOUS LES CHAMPS NE SONT PAS REMPLIS")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Suppression")
                 Return
 
 
