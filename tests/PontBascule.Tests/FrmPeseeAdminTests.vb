@@ -9,7 +9,7 @@ Public Class FrmPeseeAdminTests
         Valeur("INSERT INTO Vehicules (Immatriculation) VALUES ('1234AB01')")
         Valeur("INSERT INTO Pesee (CodePesee, N_Ticket, Campagne, Immatriculation, Produit, Emballage, Poids1, Poids2, imprime) VALUES (7, '252600007', '2025/2026', '1234AB01', '" & If(Export, "03', 'VRAC", "01', 'SAC BROUSSE") & "', 20000, 8000, 1)")
         Valeur("INSERT INTO PeseeAnalyseCacao (CodePesee, NumeroAnalyse, Grainnage) VALUES (7, 'A12', 98)")
-        If Export Then Valeur("INSERT INTO PeseeEmpotage (CodePesee, Destination_Nav, ConteneurA_Nav, TareContA, TareContB) VALUES (7, 'ANVERS', 'MSKU1234567', '2200', '0')")
+        If Export Then Valeur("INSERT INTO PeseeEmpotage (CodePesee, Destination_Nav, ConteneurA_Nav, TareContA, TareContB) VALUES (7, 'ANVERS', 'MSKU1234567', '2200', '0')") Else Valeur("INSERT INTO PeseeEmpotage (CodePesee) VALUES (7)")
         Dim Ecran As New FrmPeseeAdmin
         Ecran.Show()
         Ecran.ComboBox1.SelectedIndex = Ecran.ComboBox1.Items.IndexOf("252600007")
@@ -23,6 +23,9 @@ Public Class FrmPeseeAdminTests
         Assert.Equal("20000", Ecran.TextBoxPoids1.Text)
         Assert.Equal("CACAO BROUSSE", Ecran.ComboProduit.Text)
         Assert.Equal("A12", Ecran.TextBoxNumeroAnalyse.Text)
+        ' With no container, both tares are empty: a corrected weight still gives its net.
+        Ecran.TextBoxPoids2.Text = "9000"
+        Assert.Equal("11000", Ecran.TextBoxPoidsNet.Text)
         Ecran.Close()
     End Sub
 

@@ -68,6 +68,13 @@ Public Class FrmPeseeTests
         F.Btn_Capture.PerformClick()
         F.TxtBoxHumidite.Text = "12"
         Messages(Sub() F.Btn_Enregistrer.PerformClick())
+        F.ComboVehicule.SelectedValue = "AB-123"
+        F.ComboProduit.Text = "NOIX DE CAJOU EXPORT"
+        F.ComboPem.SelectedValue = 8
+        F.Btn_Capture.PerformClick()
+        F.TextBoxHumidite.Text = "9"
+        Messages(Sub() F.Btn_Enregistrer.PerformClick())
+        Assert.Equal(9.0, Valeur("SELECT Humidite FROM PeseeAnalyseCacao WHERE CodePesee=3"))
         Assert.Equal(7.0, Valeur("SELECT Humidite FROM PeseeAnalyseCacao WHERE CodePesee=1"))
         Assert.Equal("MSKU123", Valeur("SELECT ConteneurA_Nav FROM PeseeEmpotage WHERE CodePesee=1"))
         Assert.Equal("12", Valeur("SELECT Humidite FROM PeseeAnalyseCafe WHERE CodePesee=2"))

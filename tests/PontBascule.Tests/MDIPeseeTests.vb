@@ -51,6 +51,9 @@ Public Class MDIPeseeTests
         Loop
         Dim Captures As Process() = Process.GetProcessesByName("Capture")
         Assert.Equal(1, Captures.Length)
+        ' The ADMIN profile leaves Capture running when it closes the program.
+        Principal.Close()
+        Assert.False(Captures(0).HasExited)
         Captures(0).Kill()
     End Sub
 

@@ -22,7 +22,10 @@ Public Class UtilisateurTests
     <Fact>
     Public Sub La_question_change_et_le_compte_se_supprime()
         Dim Ecran = Ouvrir()
-        Ecran.TextBox2.Text = "secret" : Ecran.TextBox3.Text = "Chien ?" : Ecran.TextBox4.Text = "REX"
+        Ecran.TextBox2.Text = "faux" : Ecran.TextBox3.Text = "Chien ?" : Ecran.TextBox4.Text = "REX"
+        Assert.Equal({"Nom d'utilisateur ou mot de passe incorrect!"}, Messages(Sub() Ecran.Button7.PerformClick()))
+        Assert.Equal({"Nom d'utilisateur ou mot de passe incorrect!"}, Messages(Sub() Ecran.Button4.PerformClick()))
+        Ecran.TextBox2.Text = "secret"
         Messages(Sub() Ecran.Button7.PerformClick())
         Assert.Equal("REX", Valeur("SELECT reponse FROM `user` WHERE nomut='PAUL'"))
         Messages(Sub() Ecran.Button4.PerformClick())
