@@ -20,4 +20,6 @@ cat ../xunit.log
 pkill -f "$PWD/Capture.exe"
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' ../xunit.log | tail -1 |
   while read -r total errors failed skipped; do echo "tests: $((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"; done
+# A test that ends the process (End) leaves no summary: the run has failed.
+grep -q "Total: " ../xunit.log || { echo "tests: the run stopped before its summary"; code=1; }
 exit $code
