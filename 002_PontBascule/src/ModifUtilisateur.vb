@@ -17,8 +17,7 @@ Public Class ModifUtilisateur
         Dim GroupClient As String
         Dim MonFich As StreamReader = New StreamReader(Application.StartupPath & "\User.ini")
         Using MonFich
-            Dim someDOswCOntent As String = MonFich.ReadLine()
-            GroupClient = UCase(someDOswCOntent)
+            GroupClient = UCase(MonFich.ReadLine())
         End Using
         ComboBox1.Text = GroupClient
         If GroupClient = "ADMIN" Then
