@@ -149,7 +149,7 @@ Public Class MDIPesee
         Dim F_INICorps As StreamReader
 
         Dim cpt As Integer = 0
-        ' The first line of User.ini is the user name and the second goes to ToolStripLabel2; any
+        ' The first line of User.ini is the profile and the second goes to ToolStripLabel2; any
         ' further lines are read and ignored.
         F_INICorps = New StreamReader(Application.StartupPath & "\User.ini")
         Do While F_INICorps.Peek <> -1
@@ -221,22 +221,21 @@ Public Class MDIPesee
     Private Sub ActivationCommande()
 
         Dim valtxt As String
-        Dim CodeUser As String = String.Empty
-        Dim NomUser As String
+        Dim Profil As String
         Using F_INI As New StreamReader(Application.StartupPath & "\User.ini")
             valtxt = F_INI.ReadLine()
 
-            ' The label shows the name upper-cased between bars, while the profile lookup below
+            ' The label shows the profile upper-cased between bars, while the lookup below
             ' uses the line as read. An empty file gives Nothing, which is replaced by an empty
             ' string for the query.
             ToolStripLabel1.Text = " | " + UCase(valtxt) + " | "
-            NomUser = valtxt
+            Profil = valtxt
         End Using
 
         '//******************************************************************************************************
 
         MonDA = New OleDb.OleDbDataAdapter("SELECT * FROM Profils where profil=? ", TELLATOR_Cnx)
-        MonDA.SelectCommand.Parameters.AddWithValue("@profil", If(NomUser, String.Empty))
+        MonDA.SelectCommand.Parameters.AddWithValue("@profil", If(Profil, String.Empty))
         Try
             Try
                 MonDataSet.Tables("hkf").Clear()
@@ -270,7 +269,7 @@ Public Class MDIPesee
 
         Datatable = Nothing
 
-        Select Case NomUser
+        Select Case Profil
             Case "ADMIN"
                 GestionAcces()
             Case "GES"
@@ -371,7 +370,7 @@ Public Class MDIPesee
 
     Private Sub BarButtonItem14_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem14.ItemClick
         Dim ch As String
-        Dim Adrligne_CBverfi As Integer = 0
+        Dim DerniereLigne As Integer = 0
 
         MonDA = New OleDb.OleDbDataAdapter("SELECT * FROM etatconnexion ", TELLATOR_Cnx)
         Try
@@ -388,14 +387,14 @@ Public Class MDIPesee
 
         Dim DataTable As DataTable = MonDataSet.Tables("hkf")
 
-        Adrligne_CBverfi = DataTable.Rows.Count - 1
+        DerniereLigne = DataTable.Rows.Count - 1
 
         DataTable = Nothing
 
 
         ' DataTable was only a local reference, and the table still lives in MonDataSet. The last
         ' row returned is used, and an empty etatconnexion gives index -1 and throws.
-        ch = MonDataSet.Tables("hkf").Rows(Adrligne_CBverfi).Item("EdStatut")
+        ch = MonDataSet.Tables("hkf").Rows(DerniereLigne).Item("EdStatut")
 
         Dim CU As InitUtilisateur = New InitUtilisateur()
         ' Only an "ADMIN" status enables Label4 and Label6; Label5 is enabled in both cases.
