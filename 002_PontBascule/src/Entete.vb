@@ -9,7 +9,6 @@ Public Class Entete
         MonDA = New OleDbDataAdapter("SELECT * FROM Entete ", TELLATOR_Cnx)
         'remplissage du DataSet MonDataSet via MonDA
         MonDA.Fill(MonDataSet, "Entete")
-        Dim diminutaire As Int32
         With MonDataSet.Tables("Entete")
             ' A non-zero row count counts as True: an existing header switches saving to update
             ' mode. Only the first row is shown.
@@ -23,9 +22,8 @@ Public Class Entete
                 TextBox4.Text = .Rows(0).Item("Fax").ToString
                 TextBox5.Text = .Rows(0).Item("email").ToString
                 TextBox6.Text = .Rows(0).Item("logo").ToString
-                diminutaire = Len(TextBox6.Text)
                 ' An empty logo path skips the image load.
-                If diminutaire Then
+                If Len(TextBox6.Text) Then
                     ' A missing or unreadable image file leaves the picture empty and raises no
                     ' message.
                     Try
@@ -139,7 +137,7 @@ Public Class Entete
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim dialogue As OpenFileDialog =
             New OpenFileDialog
-        Dim strChemCheque As String = String.Empty 'La chaine contenant le chemin d’accès de l’image
+        Dim strCheminImage As String = String.Empty 'La chaine contenant le chemin d’accès de l’image
         If dialogue.ShowDialog = DialogResult.OK Then 'Si le dialogue a bien été validé
 
             Try
@@ -157,9 +155,9 @@ Public Class Entete
 
         ' A cancelled dialog leaves FileName empty, which keeps the previous path. A chosen file's
         ' path is kept only when the image loaded.
-        strChemCheque = dialogue.FileName 'On récupère le chemin d’accès
-        If Not String.IsNullOrEmpty(strChemCheque) Then
-            TextBox6.Text = strChemCheque
+        strCheminImage = dialogue.FileName 'On récupère le chemin d’accès
+        If Not String.IsNullOrEmpty(strCheminImage) Then
+            TextBox6.Text = strCheminImage
         End If
 
     End Sub
