@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Public Class PoseQuestion
     Dim MonDA As OleDbDataAdapter
     Dim MonDataSet As New DataSet
-    Dim TT, aa As Integer
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         TextBox1.Text = UCase(TextBox1.Text)
@@ -18,9 +17,7 @@ Public Class PoseQuestion
                 MonDA.Fill(MonDataSet, "hkf")
             End Try
             Dim List As DataTable
-            TT = MonDataSet.Tables.Count
-            aa = MonDataSet.Tables(0).Rows.Count
-            If aa = 0 Then
+            If MonDataSet.Tables(0).Rows.Count = 0 Then
                 MsgBox("Vous n'avez pas indiqué la bonne reponse!", MsgBoxStyle.Critical, "Question secréte")
                 Timer2.Interval = 10
                 Timer2.Start()
@@ -54,9 +51,7 @@ Public Class PoseQuestion
                 MonDA.Fill(MonDataSet, "hkf")
             End Try
             Dim List As DataTable
-            TT = MonDataSet.Tables.Count
-            aa = MonDataSet.Tables(0).Rows.Count
-            If aa = 0 Then
+            If MonDataSet.Tables(0).Rows.Count = 0 Then
                 MsgBox("Vous n'avez pas indiqué la bonne reponse!", MsgBoxStyle.Critical, "Question secréte")
                 Timer2.Interval = 10
                 Timer2.Start()
