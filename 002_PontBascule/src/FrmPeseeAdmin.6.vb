@@ -12,7 +12,7 @@ Partial Public Class FrmPeseeAdmin
         Dim Sql As String = ""
         ' The typed text is captured before the list is refilled and written back afterwards, so
         ' the box still shows the new place after the refresh.
-        Dim Dccur As String = ComboProvenance.Text
+        Dim ComboSaved As String = ComboProvenance.Text
         ' OleDb binds ? placeholders by position, so the parameter name added below is not used
         ' for matching. Only the order of added parameters counts.
         Rs = New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Localites where Localité=?", TELLATOR_Cnx)
@@ -41,7 +41,7 @@ Partial Public Class FrmPeseeAdmin
             Finally
                 MonDA.Fill(MonDataSet, "Localites")
             End Try
-            ComboProvenance.Text = Dccur
+            ComboProvenance.Text = ComboSaved
         End If
     End Sub
 
@@ -54,7 +54,7 @@ Partial Public Class FrmPeseeAdmin
         Dim Rs As OleDbCommand
         Dim RsChr As OleDbDataReader
         Dim Sql As String = ""
-        Dim Dccur As String = ComboDestination.Text
+        Dim ComboSaved As String = ComboDestination.Text
         Rs = New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Localites where Localité=?", TELLATOR_Cnx)
         Rs.Parameters.AddWithValue("@Localite", ComboDestination.Text)
         RsChr = Rs.ExecuteReader
@@ -74,7 +74,7 @@ Partial Public Class FrmPeseeAdmin
             Finally
                 MonDA.Fill(MonDataSet, "Localites")
             End Try
-            ComboDestination.Text = Dccur
+            ComboDestination.Text = ComboSaved
         End If
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class FrmPeseeAdmin
         Dim Sql As String = ""
         ' The box gets the uppercased text back, while the row inserted below holds the text as
         ' typed.
-        Dim Dccur As String = UCase(ComboRemorque.Text)
+        Dim ComboSaved As String = UCase(ComboRemorque.Text)
         Rs = New OleDbCommand("SELECT COUNT(*) AS Nombre FROM vehicules where immatriculation=?", TELLATOR_Cnx)
         Rs.Parameters.AddWithValue("@Immatriculation", ComboRemorque.Text)
         RsChr = Rs.ExecuteReader
@@ -221,7 +221,7 @@ Partial Public Class FrmPeseeAdmin
             Finally
                 MonDA.Fill(MonDataSet, "Remorque")
             End Try
-            ComboRemorque.Text = Dccur
+            ComboRemorque.Text = ComboSaved
         End If
     End Sub
 
@@ -230,7 +230,7 @@ Partial Public Class FrmPeseeAdmin
         Dim Rs As OleDbCommand
         Dim RsChr As OleDbDataReader
         Dim Sql As String = ""
-        Dim Dccur As String = UCase(ComboTransporteur.Text)
+        Dim ComboSaved As String = UCase(ComboTransporteur.Text)
         Rs = New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Transporteurs where idTransporteur=?", TELLATOR_Cnx)
         Rs.Parameters.AddWithValue("@idTransporteur", ComboTransporteur.Text)
         RsChr = Rs.ExecuteReader
@@ -250,7 +250,7 @@ Partial Public Class FrmPeseeAdmin
             Finally
                 MonDA.Fill(MonDataSet, "Transporteur")
             End Try
-            ComboTransporteur.Text = Dccur
+            ComboTransporteur.Text = ComboSaved
         End If
     End Sub
 

@@ -990,7 +990,7 @@ Partial Public Class FrmPeseeAdmin
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboChauffeur.Text)
         Dim TELLATOR_Cnx_OleDbDataReader5 As OleDbDataReader
         Dim Chaine5 As String = ""
-        Dim ID5 As String = ComboChauffeur.Text
+        Dim ComboSaved As String = ComboChauffeur.Text
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
@@ -1014,7 +1014,7 @@ Partial Public Class FrmPeseeAdmin
                 MonDA.Fill(MonDataSet, "Chauffeurs")
             End Try
             ' Puts back the text captured before the insert and reload.
-            ComboChauffeur.Text = ID5
+            ComboChauffeur.Text = ComboSaved
         End If
     End Sub
 

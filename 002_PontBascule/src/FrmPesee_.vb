@@ -280,7 +280,7 @@ Partial Public Class FrmPesee
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboChauffeur.Text)
         Dim TELLATOR_Cnx_OleDbDataReader5 As OleDbDataReader
         Dim Chaine5 As String = ""
-        Dim ID5 As String = ComboChauffeur.Text
+        Dim ComboSaved As String = ComboChauffeur.Text
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
         NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
@@ -304,7 +304,7 @@ Partial Public Class FrmPesee
                 MonDA.Fill(MonDataSet, "Chauffeurs")
             End Try
             ' Puts back the text captured before the insert and reload.
-            ComboChauffeur.Text = ID5
+            ComboChauffeur.Text = ComboSaved
         End If
     End Sub
     ''' <summary>
@@ -312,19 +312,19 @@ Partial Public Class FrmPesee
     ''' counts as existing for the other.
     ''' </summary>
     Private Sub ComboProvenance_Leave(sender As Object, e As EventArgs) Handles ComboProvenance.Leave
-        Dim NBChauffeur As Integer
+        Dim Nombre As Integer
 
         Dim TELLATOR_Cnx_OleDbCommand5 As New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Localites where Localité=?", TELLATOR_Cnx)
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboProvenance.Text)
         Dim TELLATOR_Cnx_OleDbDataReader5 As OleDbDataReader
         Dim Chaine5 As String = ""
-        Dim ID5 As String = ComboProvenance.Text
+        Dim ComboSaved As String = ComboProvenance.Text
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
-        NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        Nombre = TELLATOR_Cnx_OleDbDataReader5.Item(0)
         TELLATOR_Cnx_OleDbDataReader5.Close()
 
-        If NBChauffeur = 0 And ComboProvenance.Text <> vbNullString Then
+        If Nombre = 0 And ComboProvenance.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
             Chaine5 = "INSERT INTO Localites (Localité) VALUES (?)"
             MonDA.InsertCommand = New OleDb.OleDbCommand(Chaine5, TELLATOR_Cnx)
@@ -340,7 +340,7 @@ Partial Public Class FrmPesee
                 MonDA.Fill(MonDataSet, "Localites")
             End Try
 
-            ComboProvenance.Text = ID5
+            ComboProvenance.Text = ComboSaved
         End If
     End Sub
     Private Sub ComboProvenance_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboProvenance.SelectedIndexChanged
@@ -349,19 +349,19 @@ Partial Public Class FrmPesee
     End Sub
 
     Private Sub ComboDestination_Leave(sender As Object, e As EventArgs) Handles ComboDestination.Leave
-        Dim NBChauffeur As Integer
+        Dim Nombre As Integer
 
         Dim TELLATOR_Cnx_OleDbCommand5 As New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Localites where Localité=?", TELLATOR_Cnx)
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboDestination.Text)
         Dim TELLATOR_Cnx_OleDbDataReader5 As OleDbDataReader
         Dim Chaine5 As String = ""
-        Dim ID5 As String = ComboDestination.Text
+        Dim ComboSaved As String = ComboDestination.Text
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
-        NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        Nombre = TELLATOR_Cnx_OleDbDataReader5.Item(0)
         TELLATOR_Cnx_OleDbDataReader5.Close()
 
-        If NBChauffeur = 0 And ComboDestination.Text <> vbNullString Then
+        If Nombre = 0 And ComboDestination.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
             Chaine5 = "INSERT INTO Localites (Localité) VALUES (?)"
             MonDA.InsertCommand = New OleDb.OleDbCommand(Chaine5, TELLATOR_Cnx)
@@ -376,7 +376,7 @@ Partial Public Class FrmPesee
             Finally
                 MonDA.Fill(MonDataSet, "Localites")
             End Try
-            ComboDestination.Text = ID5
+            ComboDestination.Text = ComboSaved
         End If
     End Sub
 
@@ -524,7 +524,7 @@ Partial Public Class FrmPesee
     ''' reload goes into the DataSet table "Remorque".
     ''' </summary>
     Private Sub ComboRemorque_Leave(sender As Object, e As EventArgs) Handles ComboRemorque.Leave
-        Dim NBChauffeur As Integer
+        Dim Nombre As Integer
 
         Dim TELLATOR_Cnx_OleDbCommand5 As New OleDbCommand("SELECT COUNT(*) AS Nombre FROM vehicules where immatriculation=?", TELLATOR_Cnx)
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboRemorque.Text)
@@ -532,13 +532,13 @@ Partial Public Class FrmPesee
         Dim Chaine5 As String = ""
         ' The box is shown in upper case after an insert. The count and the inserted row use the
         ' text as typed.
-        Dim ID5 As String = UCase(ComboRemorque.Text)
+        Dim ComboSaved As String = UCase(ComboRemorque.Text)
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
-        NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        Nombre = TELLATOR_Cnx_OleDbDataReader5.Item(0)
         TELLATOR_Cnx_OleDbDataReader5.Close()
 
-        If NBChauffeur = 0 And ComboRemorque.Text <> vbNullString Then
+        If Nombre = 0 And ComboRemorque.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
             Chaine5 = "INSERT INTO vehicules (Immatriculation) VALUES (?)"
             MonDA.InsertCommand = New OleDb.OleDbCommand(Chaine5, TELLATOR_Cnx)
@@ -553,27 +553,27 @@ Partial Public Class FrmPesee
             Finally
                 MonDA.Fill(MonDataSet, "Remorque")
             End Try
-            ComboRemorque.Text = ID5
+            ComboRemorque.Text = ComboSaved
         End If
     End Sub
     ''' <summary>
     ''' Only the idTransporteur column is reloaded, into the DataSet table "Transporteur".
     ''' </summary>
     Private Sub ComboTransporteur_Leave(sender As Object, e As EventArgs) Handles ComboTransporteur.Leave
-        Dim NBChauffeur As Integer
+        Dim Nombre As Integer
 
         Dim TELLATOR_Cnx_OleDbCommand5 As New OleDbCommand("SELECT COUNT(*) AS Nombre FROM Transporteurs where idTransporteur=?", TELLATOR_Cnx)
         TELLATOR_Cnx_OleDbCommand5.Parameters.AddWithValue("?", ComboTransporteur.Text)
         Dim TELLATOR_Cnx_OleDbDataReader5 As OleDbDataReader
         Dim Chaine5 As String = ""
         ' As with trailers, the upper-case form is used only for the displayed text.
-        Dim ID5 As String = UCase(ComboTransporteur.Text)
+        Dim ComboSaved As String = UCase(ComboTransporteur.Text)
         TELLATOR_Cnx_OleDbDataReader5 = TELLATOR_Cnx_OleDbCommand5.ExecuteReader
         TELLATOR_Cnx_OleDbDataReader5.Read()
-        NBChauffeur = TELLATOR_Cnx_OleDbDataReader5.Item(0)
+        Nombre = TELLATOR_Cnx_OleDbDataReader5.Item(0)
         TELLATOR_Cnx_OleDbDataReader5.Close()
 
-        If NBChauffeur = 0 And ComboTransporteur.Text <> vbNullString Then
+        If Nombre = 0 And ComboTransporteur.Text <> vbNullString Then
             MonDA = New OleDbDataAdapter
             Chaine5 = "INSERT INTO Transporteurs (idTransporteur) VALUES (?)"
             MonDA.InsertCommand = New OleDb.OleDbCommand(Chaine5, TELLATOR_Cnx)
@@ -588,7 +588,7 @@ Partial Public Class FrmPesee
             Finally
                 MonDA.Fill(MonDataSet, "Transporteur")
             End Try
-            ComboTransporteur.Text = ID5
+            ComboTransporteur.Text = ComboSaved
         End If
     End Sub
     Private Sub ComboTransporteur_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboTransporteur.SelectedIndexChanged
