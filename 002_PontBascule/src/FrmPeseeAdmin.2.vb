@@ -12,7 +12,7 @@ Partial Public Class FrmPeseeAdmin
     ''' Runs however the form is closed, so the weighing button in the main window is always
     ''' re-enabled here and the helper process started for this screen is ended with it.
     ''' </summary>
-    Private Sub FrmPesee_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmPeseeAdmin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'On réactive le bouton
         MDIPesee.BarButtonItemPesee.Enabled = True
         FermerExcel()

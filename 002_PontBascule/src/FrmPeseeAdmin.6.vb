@@ -292,7 +292,7 @@ Partial Public Class FrmPeseeAdmin
 
     End Sub
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles btn_VersReglement.Click
+    Private Sub btn_VersReglement_Click(sender As System.Object, e As System.EventArgs) Handles btn_VersReglement.Click
         VersReglement()
     End Sub
     Private Sub ComboFournisseur_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboFournisseur.SelectedIndexChanged

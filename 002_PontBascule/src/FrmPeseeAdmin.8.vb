@@ -12,7 +12,7 @@ Partial Public Class FrmPeseeAdmin
     ''' choosing one loads it (ComboBox1_SelectedIndexChanged).
     ''' </summary>
     Private Sub FrmPeseeAdmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Re-enabled in FrmPesee_FormClosing.
+        ' Re-enabled in FrmPeseeAdmin_FormClosing.
         MDIPesee.BarButtonItemPesee.Enabled = False
         Call main()
         Try

@@ -540,7 +540,7 @@ Public Class MDIPesee
         Entete.Show()
     End Sub
 
-    Private Sub BarButtonItem9_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemRegl.ItemClick
+    Private Sub BarButtonItemRegl_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemRegl.ItemClick
         FrmReglement.ShowDialog()
     End Sub
 
