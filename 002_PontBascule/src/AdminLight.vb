@@ -63,7 +63,6 @@ Public Class AdminLight
         End If
     End Sub
     Private Sub spvChargerReedition()
-        Dim j As Integer = 0
         ' OLE DB binds ? placeholders by position; the parameter name is ignored.
         Dim Cmd As New OleDb.OleDbCommand("SELECT * FROM Pesee WHERE N_Ticket=?", TELLATOR_Cnx)
         Cmd.Parameters.AddWithValue("@N_Ticket", ComboBox1.Text)
@@ -81,7 +80,6 @@ Public Class AdminLight
                 ComboBox1.Text = .Rows(i)("N_Ticket") 'Utilisez la bonne casse pour le nom du champ!
                 TextBox6.Text = .Rows(i)("codepesee")
             End With
-            j = 10
         End If
 
     End Sub

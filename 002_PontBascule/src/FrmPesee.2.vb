@@ -19,19 +19,16 @@ Partial Public Class FrmPesee
     End Sub
 
     Private Sub ActivationCommande()
-        Dim UserLine, SousPart As String
-        Dim lineText As String = String.Empty
+        Dim UserLine As String
 
         Using objReader As New System.IO.StreamReader(Application.StartupPath & "\User.ini")
             UserLine = objReader.ReadLine
-
-            SousPart = UserLine
         End Using
 
         ' The profile name is the first line of User.ini; If() passes an empty string when the
         ' file is empty and ReadLine returns Nothing.
         MonDA = New OleDb.OleDbDataAdapter("SELECT * FROM Profils where profil=? ", TELLATOR_Cnx)
-        MonDA.SelectCommand.Parameters.AddWithValue("@profil", If(SousPart, String.Empty))
+        MonDA.SelectCommand.Parameters.AddWithValue("@profil", If(UserLine, String.Empty))
         Try
             ' Clear first so Fill does not append a second copy of the profile rows. On the first
             ' call the "hkf" table does not exist yet; that exception is ignored, and Finally
@@ -190,10 +187,7 @@ Partial Public Class FrmPesee
         Dim MynodeN As New TreeNode
 
 
-        Dim MesDatasetV As New DataSet
         Dim i As Integer
-
-        Dim MotCle(0) As TreeNode
 
 
         'le repertoire---------

@@ -30,10 +30,7 @@ Partial Public Class FrmPeseeAdmin
         Dim MynodeN As New TreeNode
 
 
-        Dim MesDatasetV As New DataSet
         Dim i As Integer
-
-        Dim MotCle(0) As TreeNode
 
 
         'le repertoire---------
