@@ -405,7 +405,7 @@ Partial Public Class FrmPesee
         If Len(ComboConformite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET Conformite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -414,7 +414,7 @@ Partial Public Class FrmPesee
         If Len(ComboAcceptation.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET Acceptation=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -424,7 +424,7 @@ Partial Public Class FrmPesee
             SQL = "UPDATE Pesee SET Observations=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
             ' The Observations column is filled from TextBox15.
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBox15.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBox15.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -440,7 +440,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxContA.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET ConteneurA=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxContA.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxContA.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If

@@ -102,7 +102,7 @@ Partial Public Class FrmPesee
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
             ' OleDb binds ? placeholders by position and ignores parameter names. The value must
             ' be added before the code so they match the order in the SQL.
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxDateAnalyse.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxDateAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -126,77 +126,77 @@ Partial Public Class FrmPesee
             ' Values are sent as strings, and the database converts them to the column type. Text
             ' that will not convert makes ExecuteNonQuery throw, and the remaining fields are not
             ' saved.
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxHumidite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxHumidite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxGermees.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Germees=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxGermees.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxGermees.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(ComboGrade.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Grade=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboGrade.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboGrade.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxGrainnage.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Grainnage=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxGrainnage.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxGrainnage.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxMatEtrang.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Mat_Etrangeres=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMatEtrang.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMatEtrang.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxMitees.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Mitees=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMitees.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMitees.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxBrisures.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Brisures=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxBrisures.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxMoisies.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Moisies=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMoisies.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxMoisies.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxArdoises.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Ardoises=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxArdoises.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxArdoises.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(ComboConformite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Conformite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(ComboAcceptation.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Acceptation=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -205,35 +205,35 @@ Partial Public Class FrmPesee
             ' box.
             strsql = "UPDATE PeseeAnalyseCacao SET CCQ=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxControle.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxControle.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxDefectueux.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Defectueux=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxDefectueux.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxDefectueux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxPlates.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Plates=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxPlates.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxPlates.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxViolettes.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Violettes=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxViolettes.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxViolettes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxRefaction.Text) <> 0 And TextBoxPesee.Text <> "" Then
             strsql = "UPDATE PeseeAnalyseCacao SET Refaction=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(strsql, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxRefaction.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxRefaction.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If

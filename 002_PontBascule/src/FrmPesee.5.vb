@@ -33,7 +33,7 @@ Partial Class FrmPesee
             ' OleDb binds "?" placeholders by position, not by name, so the parameter names are
             ' only labels. The value must be added first and codepesee second. Swapping the two
             ' lines would write the code into DateAnalyse and search for the date as the key.
-            MonDA.UpdateCommand.Parameters.AddWithValue("@DateAnalyse", Me.TxtBoxDateAnalyse.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@DateAnalyse", Me.TxtBoxDateAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             ' The number of rows affected is ignored. If no PeseeAnalyseCafe row exists yet for
             ' this codepesee, nothing is written and no error is raised, so the row has to be
@@ -50,7 +50,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET NumeroAnalyse=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroAnalyse", Me.TxtBoxNumeroAnalyse.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroAnalyse", Me.TxtBoxNumeroAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -63,7 +63,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET CodeEchantillon=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@CodeEchantillon", Me.TxtBoxEchantillon.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@CodeEchantillon", Me.TxtBoxEchantillon.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -77,7 +77,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET CCQ=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@CCQ", Me.TxtBoxControle.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@CCQ", Me.TxtBoxControle.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -90,7 +90,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Humidite=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Humidite", Me.TxtBoxHumidite.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Humidite", Me.TxtBoxHumidite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -103,7 +103,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET TotalHorsNormes=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@TotalHorsNormes", Me.TxtBoxTotalHorsNormes.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@TotalHorsNormes", Me.TxtBoxTotalHorsNormes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -117,7 +117,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsNoirs=? " &
                                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsNoirs", Me.TxtBoxGrainsNoirs.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsNoirs", Me.TxtBoxGrainsNoirs.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '*************************************************************************
@@ -130,7 +130,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsDemiSombres=? " &
                   "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsDemiSombres", Me.TxtBoxDemiSombres.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsDemiSombres", Me.TxtBoxDemiSombres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -141,7 +141,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsSombres=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsSombres", Me.TxtBoxGrainsSombres.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsSombres", Me.TxtBoxGrainsSombres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -152,7 +152,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsIndesirables=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsIndesirables", Me.TxtBoxGrainsIndesirables.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsIndesirables", Me.TxtBoxGrainsIndesirables.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -163,7 +163,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsSpongieux=? " &
            "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsSpongieux", Me.TxtBoxGrainsSpongieux.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsSpongieux", Me.TxtBoxGrainsSpongieux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -174,7 +174,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsImmatures=? " &
                                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsImmatures", Me.TxtBoxGrainsImmatures.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsImmatures", Me.TxtBoxGrainsImmatures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -185,7 +185,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET GrainsScolytes=? " &
                      "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsScolytes", Me.TxtBoxGrainsScolytes.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@GrainsScolytes", Me.TxtBoxGrainsScolytes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -198,7 +198,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Brisures=? " &
                                  "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Brisures", Me.TxtBoxBrisures.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Brisures", Me.TxtBoxBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -209,7 +209,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET MicroBrisures=? " &
                     "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@MicroBrisures", Me.txtMicroBrisures.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@MicroBrisures", Me.txtMicroBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -220,7 +220,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Parches=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Parches", Me.txtParches.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Parches", Me.txtParches.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -233,7 +233,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Cerises=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Cerises", Me.txtCerise.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Cerises", Me.txtCerise.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -244,7 +244,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET DemiCerises=? " &
                   "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@DemiCerises", Me.txtDemiCerise.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@DemiCerises", Me.txtDemiCerise.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -256,7 +256,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Coques=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Coques", Me.txtCoque.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Coques", Me.txtCoque.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -267,7 +267,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Peaux=? " &
              "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Peaux", Me.txtPeaux.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Peaux", Me.txtPeaux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -278,7 +278,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET MatieresEtrangeres=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@MatieresEtrangeres", Me.txtMatieresEtrangeres.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@MatieresEtrangeres", Me.txtMatieresEtrangeres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -292,7 +292,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET TotalDechet=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@TotalDechet", Me.txtDechets.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@TotalDechet", Me.txtDechets.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -305,7 +305,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET CafeVert=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@CafeVert", Me.txtCafeVert.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@CafeVert", Me.txtCafeVert.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -319,7 +319,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Tamis18=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis18", Me.txtTamis18.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis18", Me.txtTamis18.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -330,7 +330,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Tamis16=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis16", Me.txtTamis16.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis16", Me.txtTamis16.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -341,7 +341,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Tamis14=? " &
               "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis14", Me.txtTamis14.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis14", Me.txtTamis14.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -352,7 +352,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Tamis12=? " &
              "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis12", Me.txtTamis12.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis12", Me.txtTamis12.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -363,7 +363,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Tamis10=? " &
                          "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis10", Me.txtTamis10.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Tamis10", Me.txtTamis10.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -374,7 +374,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET TamisBase=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@TamisBase", Me.txtTamisBase.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@TamisBase", Me.txtTamisBase.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -387,7 +387,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET G0=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@G0", Me.txtG0.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@G0", Me.txtG0.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -398,7 +398,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET G1=? " &
                "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@G1", Me.txtG1.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@G1", Me.txtG1.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -409,7 +409,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET G2=? " &
               "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@G2", Me.txtG2.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@G2", Me.txtG2.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -420,7 +420,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET G3=? " &
              "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@G3", Me.txtG3.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@G3", Me.txtG3.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -431,7 +431,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET G4=? " &
                          "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@G4", Me.txtG4.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@G4", Me.txtG4.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -444,7 +444,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET HN=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@HN", Me.txtHN.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@HN", Me.txtHN.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -457,7 +457,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Conformite=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Conformite", Me.ComboConformite.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Conformite", Me.ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -470,7 +470,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Acceptation=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Acceptation", Me.ComboAcceptation.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Acceptation", Me.ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************
@@ -483,7 +483,7 @@ Partial Class FrmPesee
             Saisie = "UPDATE PeseeAnalyseCafe SET Grade=? " &
                 "WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(Saisie, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Grade", Me.ComboGradeCafe.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Grade", Me.ComboGradeCafe.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", Me.TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
             '***********************************************************************

@@ -19,7 +19,7 @@ Partial Public Class FrmPesee
             ' are only labels.
             sql = "UPDATE PeseeEmpotage SET Port=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@Port", TextBoxPort.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@Port", TextBoxPort.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -27,7 +27,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxAconier.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET Acconier=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@Acconier", TextBoxAconier.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@Acconier", TextBoxAconier.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -35,7 +35,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxNavire.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET Navire=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@Navire", TextBoxNavire.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@Navire", TextBoxNavire.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -43,7 +43,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxDestNavire.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET Destination_Nav=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@Destination_Nav", TextBoxDestNavire.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@Destination_Nav", TextBoxDestNavire.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -51,7 +51,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxFo.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroFo=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroFo", TextBoxFo.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroFo", TextBoxFo.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -59,7 +59,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxLivraison.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroLiVraison=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLiVraison", TextBoxLivraison.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLiVraison", TextBoxLivraison.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -67,7 +67,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxRecolte.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET AnneeRecolte=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@AnneeRecolte", TextBoxRecolte.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@AnneeRecolte", TextBoxRecolte.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -75,7 +75,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxBooking.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroBooking=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroBooking", TextBoxBooking.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroBooking", TextBoxBooking.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -83,7 +83,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxDossier.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroDossier=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroDossier", TextBoxDossier.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroDossier", TextBoxDossier.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -91,7 +91,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxOt.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroOt=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroOt", TextBoxOt.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroOt", TextBoxOt.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -99,7 +99,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxContA.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET ConteneurA_Nav=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@ConteneurA_Nav", TextBoxContA.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@ConteneurA_Nav", TextBoxContA.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -107,7 +107,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxContB.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET ConteneurB_Nav=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@ConteneurB_Nav", TextBoxContB.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@ConteneurB_Nav", TextBoxContB.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -115,7 +115,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxPlombA.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroPlombA=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombA", TextBoxPlombA.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombA", TextBoxPlombA.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -123,7 +123,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxPlombB.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroPlombB=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombB", TextBoxPlombB.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombB", TextBoxPlombB.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -131,7 +131,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxTareContA.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET TareContA=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@TareContA", TextBoxTareContA.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@TareContA", TextBoxTareContA.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -139,7 +139,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxTareContB.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET TareContB=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@TareContB", TextBoxTareContB.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@TareContB", TextBoxTareContB.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -147,7 +147,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxNumLot.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroLot=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxNumLot.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxNumLot.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -155,7 +155,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxNumLot.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroLot=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxLotBrousse.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxLotBrousse.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -163,7 +163,7 @@ Partial Public Class FrmPesee
         If Len(cmbCodeCieMaritime.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET CieMaritime=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@CieMaritime", cmbCodeCieMaritime.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@CieMaritime", cmbCodeCieMaritime.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -171,7 +171,7 @@ Partial Public Class FrmPesee
         If Len(cmbLibelleCieMaritime.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET LibelleCieMaritime=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@LibelleCieMaritime", cmbLibelleCieMaritime.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@LibelleCieMaritime", cmbLibelleCieMaritime.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -179,7 +179,7 @@ Partial Public Class FrmPesee
         If Len(ComboExportateur.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET Exportateur=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@Exportateur", ComboExportateur.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@Exportateur", ComboExportateur.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -187,7 +187,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxPiece.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NomAgent=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NomAgent", TextBoxPiece.Text.ToString())
+            monDA.UpdateCommand.Parameters.AddWithValue("@NomAgent", TextBoxPiece.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If

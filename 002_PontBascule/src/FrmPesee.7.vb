@@ -164,9 +164,9 @@ Partial Public Class FrmPesee
         Dim intyearE As Integer = DateTime.Now.Year
 
         If intmonthE >= 10 Then
-            ComboCampagne.Text = CStr(intyearE) & "/" & CStr(intyearE + 1)
+            ComboCampagne.Text = intyearE & "/" & intyearE + 1
         Else
-            ComboCampagne.Text = CStr(intyearE - 1) & "/" & CStr(intyearE)
+            ComboCampagne.Text = intyearE - 1 & "/" & intyearE
         End If
 
         InitialiseSaisie2()

@@ -101,7 +101,7 @@ Partial Public Class FrmPeseeAdmin
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
             ' OleDb binds "?" parameters by position, not by name. The value must be added before
             ' the codepesee, matching the order of the placeholders in MaChaine.
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxDateAnalyse.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxDateAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -122,14 +122,14 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxHumidite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET humidite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxHumidite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxHumidite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxGermees.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Germees=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxGermees.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxGermees.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
 
@@ -137,14 +137,14 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboGrade.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Grade=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboGrade.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboGrade.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxGrainnage.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Grainnage=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxGrainnage.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxGrainnage.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -152,49 +152,49 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxMatEtrang.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Mat_Etrangeres=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMatEtrang.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMatEtrang.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxMitees.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Mitees=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMitees.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMitees.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxBrisures.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Brisures=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxBrisures.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxMoisies.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Moisies=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMoisies.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxMoisies.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxArdoises.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Ardoises=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxArdoises.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxArdoises.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(ComboConformite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Conformite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboConformite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(ComboAcceptation.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Acceptation=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboAcceptation.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -202,35 +202,35 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxControle.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET CCQ=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxControle.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxControle.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxDefectueux.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Defectueux=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxDefectueux.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxDefectueux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxPlates.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Plates=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPlates.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPlates.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxViolettes.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Violettes=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxViolettes.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxViolettes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(TextBoxRefaction.Text) <> 0 And TextBoxPesee.Text <> "" Then
             MaChaine = "UPDATE PeseeAnalyseCacao SET Refaction=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(MaChaine, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxRefaction.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxRefaction.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("?", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If

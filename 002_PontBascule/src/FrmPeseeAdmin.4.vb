@@ -25,7 +25,7 @@ Partial Public Class FrmPeseeAdmin
             ' "@codepesee" are never matched against the SQL, so swapping the two AddWithValue
             ' calls in any block would write the weighing code into the column and look up the
             ' field value as the key. The date goes in as the masked box's text, not as a Date.
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxDateAnalyse.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxDateAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             ' Only UPDATE is issued here, never INSERT. If PeseeAnalyseCafe has no row for this
             ' codepesee, the statement affects zero rows and the value is not stored by this
@@ -39,7 +39,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxNumeroAnalyse.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET NumeroAnalyse=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxNumeroAnalyse.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxNumeroAnalyse.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -47,7 +47,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxEchantillon.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET CodeEchantillon=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxEchantillon.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxEchantillon.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -56,7 +56,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxControle.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET CCQ=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxControle.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxControle.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -69,7 +69,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxHumidite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Humidite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxHumidite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxHumidite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -77,7 +77,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxTotalHorsNormes.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET TotalHorsNormes=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxTotalHorsNormes.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxTotalHorsNormes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -86,7 +86,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsNoirs.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsNoirs=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsNoirs.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsNoirs.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -94,7 +94,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxDemiSombres.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsDemiSombres=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxDemiSombres.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxDemiSombres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -103,7 +103,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsSombres.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsSombres=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsSombres.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsSombres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -111,7 +111,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsIndesirables.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsIndesirables=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsIndesirables.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsIndesirables.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -120,7 +120,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsSpongieux.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsSpongieux=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsSpongieux.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsSpongieux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -129,7 +129,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsImmatures.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsImmatures=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsImmatures.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsImmatures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -138,7 +138,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxGrainsScolytes.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET GrainsScolytes=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsScolytes.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxGrainsScolytes.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -146,7 +146,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TxtBoxBrisures.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Brisures=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxBrisures.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TxtBoxBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -155,7 +155,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtMicroBrisures.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET MicroBrisures=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtMicroBrisures.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtMicroBrisures.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -164,7 +164,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtParches.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Parches=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtParches.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtParches.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -173,7 +173,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtCerise.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Cerises=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCerise.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCerise.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -181,7 +181,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtDemiCerise.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET DemiCerises=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtDemiCerise.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtDemiCerise.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -189,7 +189,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtCoque.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Coques=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCoque.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCoque.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -197,7 +197,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtPeaux.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Peaux=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtPeaux.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtPeaux.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -205,7 +205,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtMatieresEtrangeres.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET MatieresEtrangeres=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtMatieresEtrangeres.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtMatieresEtrangeres.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -213,7 +213,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtDechets.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET TotalDechet=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtDechets.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtDechets.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -221,7 +221,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtCafeVert.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET CafeVert=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCafeVert.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtCafeVert.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -229,7 +229,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamis18.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Tamis18=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis18.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis18.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -237,7 +237,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamis16.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Tamis16=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis16.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis16.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -245,7 +245,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamis14.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Tamis14=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis14.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis14.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -253,7 +253,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamis12.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Tamis12=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis12.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis12.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -262,7 +262,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamis10.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Tamis10=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis10.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamis10.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -271,7 +271,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtTamisBase.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET TamisBase=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamisBase.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtTamisBase.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -279,7 +279,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtG0.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET G0=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG0.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG0.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -287,7 +287,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtG1.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET G1=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG1.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG1.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -295,21 +295,21 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtG2.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET G2=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG2.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG2.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(txtG3.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET G3=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG3.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG3.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
         If Len(txtG4.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET G4=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG4.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtG4.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -318,7 +318,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(txtHN.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET HN=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtHN.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", txtHN.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -328,7 +328,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboConformite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Conformite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -337,7 +337,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboAcceptation.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Acceptation=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -345,7 +345,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboGradeCafe.Text) <> 0 And TextBoxPesee.Text <> "" Then
             saisieAnalyse = "UPDATE PeseeAnalyseCafe SET Grade=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDb.OleDbCommand(saisieAnalyse, MdlSaigic.SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboGradeCafe.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboGradeCafe.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If

@@ -22,7 +22,7 @@ Partial Public Class FrmPeseeAdmin
             ' OleDb binds parameters by position, not by name, so the AddWithValue calls must
             ' follow the order of the ? marks: value first, codepesee second.
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Port", TextBoxPort.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Port", TextBoxPort.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -30,7 +30,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxAconier.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET Acconier=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Acconier", TextBoxAconier.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Acconier", TextBoxAconier.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -38,7 +38,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxNavire.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET Navire=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Navire", TextBoxNavire.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Navire", TextBoxNavire.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -46,7 +46,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxDestNavire.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET Destination_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@Destination", TextBoxDestNavire.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@Destination", TextBoxDestNavire.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -54,7 +54,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxFo.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroFo=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroFo", TextBoxFo.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroFo", TextBoxFo.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -62,7 +62,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxLivraison.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroLiVraison=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroLiVraison", TextBoxLivraison.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroLiVraison", TextBoxLivraison.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -70,7 +70,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxRecolte.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET AnneeRecolte=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@AnneeRecolte", TextBoxRecolte.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@AnneeRecolte", TextBoxRecolte.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -78,7 +78,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxBooking.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroBooking=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroBooking", TextBoxBooking.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroBooking", TextBoxBooking.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -86,7 +86,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxDossier.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroDossier=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroDossier", TextBoxDossier.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroDossier", TextBoxDossier.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -94,7 +94,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxOt.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroOt=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroOt", TextBoxOt.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroOt", TextBoxOt.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -103,7 +103,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxContA.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET ConteneurA_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurA", TextBoxContA.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurA", TextBoxContA.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -111,7 +111,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxContB.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET ConteneurB_Nav=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurB", TextBoxContB.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@ConteneurB", TextBoxContB.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -119,7 +119,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxPlombA.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroPlombA=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombA", TextBoxPlombA.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombA", TextBoxPlombA.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -127,7 +127,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxPlombB.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroPlombB=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombB", TextBoxPlombB.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroPlombB", TextBoxPlombB.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -135,7 +135,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxTareContA.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET TareContA=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@TareContA", TextBoxTareContA.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@TareContA", TextBoxTareContA.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -143,7 +143,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxTareContB.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET TareContB=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@TareContB", TextBoxTareContB.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@TareContB", TextBoxTareContB.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -151,7 +151,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxNumLot.Text) <> 0 And Me.TextBoxPesee.Text <> "" Then
             requete = "UPDATE PeseeEmpotage SET NumeroLot=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(requete, SAIGIC_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxNumLot.Text.ToString)
+            MonDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxNumLot.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -295,9 +295,9 @@ Partial Public Class FrmPeseeAdmin
         ' The campaign starts in October. In October to December of year N it is "N/N+1", and in
         ' January to September it is "N-1/N".
         If intmonthE >= 10 Then
-            ComboCampagne.Text = CStr(intyearE) & "/" & CStr(intyearE + 1)
+            ComboCampagne.Text = intyearE & "/" & intyearE + 1
         Else
-            ComboCampagne.Text = CStr(intyearE - 1) & "/" & CStr(intyearE)
+            ComboCampagne.Text = intyearE - 1 & "/" & intyearE
         End If
 
 

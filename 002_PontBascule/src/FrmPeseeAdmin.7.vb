@@ -717,7 +717,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboConformite.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET Conformite=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboConformite.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -726,7 +726,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(ComboAcceptation.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET Acceptation=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", ComboAcceptation.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
@@ -735,7 +735,7 @@ Partial Public Class FrmPeseeAdmin
         If Len(TextBoxContA.Text) <> 0 And TextBoxPesee.Text <> "" Then
             SQL = "UPDATE Pesee SET ConteneurA=? WHERE codepesee = ?"
             MonDA.UpdateCommand = New OleDbCommand(SQL, TELLATOR_Cnx)
-            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxContA.Text.ToString())
+            MonDA.UpdateCommand.Parameters.AddWithValue("@valeur", TextBoxContA.Text)
             MonDA.UpdateCommand.Parameters.AddWithValue("@codepesee", TextBoxPesee.Text)
             MonDA.UpdateCommand.ExecuteNonQuery()
         End If
