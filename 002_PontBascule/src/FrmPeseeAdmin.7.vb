@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.IO
 
-' The members that FrmPeseeAdmin calls and lacks, as its twin FrmPesee holds them.
+' Loading, saving and entry members, written as in the twin FrmPesee.
 Partial Public Class FrmPeseeAdmin
     Inherits System.Windows.Forms.Form
 
@@ -355,7 +355,7 @@ Partial Public Class FrmPeseeAdmin
 
         End With
 
-        ' Refreshes the count of waiting vehicles, read the same way as in Form1_Load.
+        ' Refreshes the count of waiting vehicles, read the same way as in FrmPeseeAdmin_Load.
         TextBox1.Text = TreeView1.Nodes.Item("Attente").Nodes.Count
     End Sub
 

@@ -1,9 +1,8 @@
 Imports System.Data.OleDb
 Imports CrystalDecisions.CrystalReports.Engine
 
-' The load of REEDITIONS, and the members that neither FrmPeseeAdmin nor FrmPesee held in the
-' first commit (Creer_Pesee, spvInitialiserCommandes and Btn_Imprimer_Click as FrmPesee.7.vb
-' writes them for the twin).
+' The load of REEDITIONS, with Creer_Pesee, spvInitialiserCommandes and Btn_Imprimer_Click
+' written as in the twin FrmPesee.
 Partial Public Class FrmPeseeAdmin
     Inherits System.Windows.Forms.Form
 
