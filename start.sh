@@ -4,7 +4,7 @@
 # where there is none).
 set -eo pipefail
 cd "$(dirname "$0")"
-dotnet build -nologo -v q 002_PontBascule/src/PontBascule.vbproj -o out/app
+dotnet build -nologo -v q PontBascule/PontBascule.vbproj -o out/app
 dotnet build -nologo -v q "stubs/programs/ConfigurationAlbetix/ConfigurationAlbetix.vbproj" -o out/app
 dotnet build -nologo -v q stubs/programs/Capture/Capture.vbproj -o out/capture
 cp out/capture/native/Capture.exe out/app/Capture.exe

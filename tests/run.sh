@@ -2,7 +2,7 @@
 # Builds every part and runs all the tests under Mono and Xvfb (README: "Build and test").
 set -eo pipefail
 cd "$(dirname "$0")/.."
-dotnet build -nologo -v q 001_My/src/App.vbproj
+dotnet build -nologo -v q My/App.vbproj
 dotnet build -nologo -v q tests/PontBascule.Tests/PontBascule.Tests.vbproj -o out/tests
 # The stand-in programs go in cheminAPP (the tests' folder), as start.sh puts them beside the exe.
 dotnet build -nologo -v q stubs/programs/ConfigurationAlbetix/ConfigurationAlbetix.vbproj -o out/tests
