@@ -326,8 +326,9 @@ Partial Public Class FrmPesee
     End Sub
 
     ''' <summary>
-    ''' The export lot number is the weighing's lot: EnregistrementEmpotage writes NumeroLot from
-    ''' both boxes.
+    ''' The export lot number fills the brousse lot, which can still be edited: Enregistrement
+    ''' writes the brousse lot to Pesee.N_Lot and EnregistrementEmpotage writes NumeroLot from
+    ''' TextBoxNumLot.
     ''' </summary>
     Private Sub TextBoxNumLot_TextChanged(sender As Object, e As EventArgs) Handles TextBoxNumLot.TextChanged
         TextBoxLotBrousse.Text = TextBoxNumLot.Text

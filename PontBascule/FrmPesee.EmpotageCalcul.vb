@@ -155,7 +155,7 @@ Partial Public Class FrmPesee
         If Len(TextBoxNumLot.Text) <> 0 And TextBoxPesee.Text <> "" Then
             sql = "UPDATE PeseeEmpotage SET NumeroLot=? WHERE codepesee = ?"
             monDA.UpdateCommand = New Data.OleDb.OleDbCommand(sql, TELLATOR_Cnx)
-            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxLotBrousse.Text)
+            monDA.UpdateCommand.Parameters.AddWithValue("@NumeroLot", TextBoxNumLot.Text)
             monDA.UpdateCommand.Parameters.AddWithValue("@codepesee", CDbl(TextBoxPesee.Text))
             monDA.UpdateCommand.ExecuteNonQuery()
         End If

@@ -61,6 +61,8 @@ Public Class FrmPeseeTests
         F.Btn_Capture.PerformClick()
         F.TextBoxHumidite.Text = "7"
         F.TextBoxContA.Text = "MSKU123"
+        F.TextBoxNumLot.Text = "E1"
+        F.TextBoxLotBrousse.Text = "B1"
         Messages(Sub() F.Btn_Enregistrer.PerformClick())
         F.ComboVehicule.SelectedValue = "AB-123"
         F.ComboProduit.Text = "CAFE BROUSSE"
@@ -77,6 +79,7 @@ Public Class FrmPeseeTests
         Assert.Equal(9.0, Valeur("SELECT Humidite FROM PeseeAnalyseCacao WHERE CodePesee=3"))
         Assert.Equal(7.0, Valeur("SELECT Humidite FROM PeseeAnalyseCacao WHERE CodePesee=1"))
         Assert.Equal("MSKU123", Valeur("SELECT ConteneurA_Nav FROM PeseeEmpotage WHERE CodePesee=1"))
+        Assert.Equal({"E1", "B1"}, {Valeur("SELECT NumeroLot FROM PeseeEmpotage WHERE CodePesee=1"), Valeur("SELECT N_Lot FROM Pesee WHERE CodePesee=1")})
         Assert.Equal("12", Valeur("SELECT Humidite FROM PeseeAnalyseCafe WHERE CodePesee=2"))
         F.Close()
     End Sub
