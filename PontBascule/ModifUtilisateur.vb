@@ -48,11 +48,14 @@ Public Class ModifUtilisateur
                 MonDA = New OleDbDataAdapter
 
 
-                cmd = "UPDATE `USER` SET Nomut=?,  motpasse=?, question=?, reponse=?, legroupe=? where nomut=? and motpasse=?"
+                ' TextBox3/4 are hidden in this mode: left empty, they keep the stored question and answer.
+                cmd = "UPDATE `USER` SET Nomut=?,  motpasse=?, question=IIf(?='', question, ?), reponse=IIf(?='', reponse, ?), legroupe=? where nomut=? and motpasse=?"
                 MonDA.UpdateCommand = New OleDbCommand(cmd, TELLATOR_Cnx)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@Nomut", TextBox1.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@motpasse", TextBox5.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@question", TextBox3.Text)
+                MonDA.UpdateCommand.Parameters.AddWithValue("@question", TextBox3.Text)
+                MonDA.UpdateCommand.Parameters.AddWithValue("@reponse", TextBox4.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@reponse", TextBox4.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@legroupe", ComboBox1.Text)
                 MonDA.UpdateCommand.Parameters.AddWithValue("@ancienNom", TextBox1.Text)

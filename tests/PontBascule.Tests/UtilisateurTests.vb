@@ -16,7 +16,7 @@ Public Class UtilisateurTests
         Assert.Equal({"Mot de passe incorrect!"}, Messages(Sub() Ecran.Button6.PerformClick()))
         Ecran.TextBox2.Text = "secret"
         Messages(Sub() Ecran.Button6.PerformClick())
-        Assert.Equal("neuf", Valeur("SELECT motpasse FROM `user` WHERE nomut='PAUL'"))
+        Assert.Equal({"neuf", "ABIDJAN"}, {Valeur("SELECT motpasse FROM `user` WHERE nomut='PAUL'"), Valeur("SELECT reponse FROM `user` WHERE nomut='PAUL'")})
     End Sub
 
     <Fact>
